@@ -53,12 +53,12 @@ Public Class Abfrage1
     End Sub
 
     Private Sub frmAbfrage1_Load(sender As Object, e As EventArgs) Handles Me.Load
-        Label3.Text = Me.Lektion.Title
+        Label3.Text = Me.Lektion.Name
         Label3.ForeColor = ColorTranslator.FromHtml(Settings.Load("Farbe"))
-        Form1.Text = Me.Lektion.Title & " - VocTrainor"
+        Form1.Text = Me.Lektion.Name & " - VocTrainor"
         ' Every line becomes one entry, duplicates included. GanzeListe keeps the full count for
         ' the report, while Liste shrinks.
-        Using Stream As New IO.StreamReader(Form1.Dir & "\VocTrainor\Lektionen\" & Me.Lektion.Title & ".ini")
+        Using Stream As New IO.StreamReader(Form1.Dir & "\VocTrainor\Lektionen\" & Me.Lektion.Name & ".ini")
             Dim row As String
             While Not Stream.EndOfStream
                 row = Stream.ReadLine()
@@ -89,23 +89,23 @@ Public Class Abfrage1
         Endzeit = Now()
         If Abgeschlossen Then
             ' Fields are joined with "|", so a title containing "|" shifts the later fields.
-            Form1.AddAuswertung(Now() & "|" & Lektion.Title & "|" & Korrekte & "|" & Falsche & "|" & Environment.UserName & "|" & "Abgeschlossen")
+            Form1.AddAuswertung(Now() & "|" & Lektion.Name & "|" & Korrekte & "|" & Falsche & "|" & Environment.UserName & "|" & "Abgeschlossen")
         Else
-            Form1.AddAuswertung(Now() & "|" & Lektion.Title & "|" & Korrekte & "|" & Falsche & "|" & Environment.UserName & "|" & "Abgebrochen")
+            Form1.AddAuswertung(Now() & "|" & Lektion.Name & "|" & Korrekte & "|" & Falsche & "|" & Environment.UserName & "|" & "Abgebrochen")
         End If
         Try
             ' MkDir throws if the folder already exists. Swallowing that lets a second close in
             ' the same minute for the same lesson reuse the folder, and its files are overwritten.
-            MkDir(Form1.Dir & "\VocTrainor\Auswertungen\" & Endzeit.Day & "_" & Endzeit.Month & "_" & Endzeit.Year & "_" & Endzeit.Hour & "_" & Endzeit.Minute & "_" & Lektion.Title)
+            MkDir(Form1.Dir & "\VocTrainor\Auswertungen\" & Endzeit.Day & "_" & Endzeit.Month & "_" & Endzeit.Year & "_" & Endzeit.Hour & "_" & Endzeit.Minute & "_" & Lektion.Name)
         Catch ex As Exception
 
         End Try
 
         ' The folder name has no zero padding, so 9:07 becomes _9_7_ in it.
-        Using Stream As New StreamWriter(Form1.Dir & "\VocTrainor\Auswertungen\" & Endzeit.Day & "_" & Endzeit.Month & "_" & Endzeit.Year & "_" & Endzeit.Hour & "_" & Endzeit.Minute & "_" & Lektion.Title & "\" & "Lektion.ini")
-            Stream.Write("Name: " & Lektion.Title & vbNewLine & "Sprache: " & Lektion.Sprache & vbNewLine & "Beschreibung: " & Lektion.Beschreibung & vbNewLine & "Anzahl der Vokabel: " & GanzeListe.Count)
+        Using Stream As New StreamWriter(Form1.Dir & "\VocTrainor\Auswertungen\" & Endzeit.Day & "_" & Endzeit.Month & "_" & Endzeit.Year & "_" & Endzeit.Hour & "_" & Endzeit.Minute & "_" & Lektion.Name & "\" & "Lektion.ini")
+            Stream.Write("Name: " & Lektion.Name & vbNewLine & "Sprache: " & Lektion.Sprache & vbNewLine & "Beschreibung: " & Lektion.Beschreibung & vbNewLine & "Anzahl der Vokabel: " & GanzeListe.Count)
         End Using
-        Using Stream As New StreamWriter(Form1.Dir & "\VocTrainor\Auswertungen\" & Endzeit.Day & "_" & Endzeit.Month & "_" & Endzeit.Year & "_" & Endzeit.Hour & "_" & Endzeit.Minute & "_" & Lektion.Title & "\" & "Falsche.ini")
+        Using Stream As New StreamWriter(Form1.Dir & "\VocTrainor\Auswertungen\" & Endzeit.Day & "_" & Endzeit.Month & "_" & Endzeit.Year & "_" & Endzeit.Hour & "_" & Endzeit.Minute & "_" & Lektion.Name & "\" & "Falsche.ini")
             Dim sb As New Text.StringBuilder()
             For Each s As String In ListeFalsch
                 sb.AppendLine(s)
@@ -113,7 +113,7 @@ Public Class Abfrage1
             'alle möglichen Zeichenfolgen werden mittels AppendLine zum StringBuilder hinzugefügt.
             Stream.Write(sb.ToString())
         End Using
-        Using Stream As New StreamWriter(Form1.Dir & "\VocTrainor\Auswertungen\" & Endzeit.Day & "_" & Endzeit.Month & "_" & Endzeit.Year & "_" & Endzeit.Hour & "_" & Endzeit.Minute & "_" & Lektion.Title & "\" & "Abfrage.ini")
+        Using Stream As New StreamWriter(Form1.Dir & "\VocTrainor\Auswertungen\" & Endzeit.Day & "_" & Endzeit.Month & "_" & Endzeit.Year & "_" & Endzeit.Hour & "_" & Endzeit.Minute & "_" & Lektion.Name & "\" & "Abfrage.ini")
             Stream.Write("Korrekte: " & Korrekte & vbNewLine & "Falsche: " & Falsche & vbNewLine & "Startzeit: " & StartZeit & vbNewLine & "Endzeit: " & Endzeit & vbNewLine & "Benutzer: " & Environment.UserName)
         End Using
         Timer2.Start()

@@ -17,10 +17,10 @@ Public Class Abfrage2
     Dim Endzeit As Date
 
     Private Sub Abfrage2_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Label3.Text = Lektion.Title
+        Label3.Text = Lektion.Name
         Label3.ForeColor = Drawing.ColorTranslator.FromHtml(Settings.Load("Farbe"))
-        Form1.Text = Lektion.Title & " - VocTrainor"
-        Using sr As New IO.StreamReader(Form1.Dir & "\VocTrainor\Lektionen\" & Lektion.Title & ".ini")
+        Form1.Text = Lektion.Name & " - VocTrainor"
+        Using sr As New IO.StreamReader(Form1.Dir & "\VocTrainor\Lektionen\" & Lektion.Name & ".ini")
             While Not sr.EndOfStream
                 Dim Tmp As String = sr.ReadLine
                 Liste.Add(Tmp)
@@ -115,23 +115,23 @@ Public Class Abfrage2
         Endzeit = Now
         If Abgeschlossen Then
             ' Result line: time|title|correct|wrong|user|state.
-            Form1.AddAuswertung(Now & "|" & Lektion.Title & "|" & Korrekte & "|" & Falsche & "|" & System.Environment.UserName & "|" & "Abgeschlossen")
+            Form1.AddAuswertung(Now & "|" & Lektion.Name & "|" & Korrekte & "|" & Falsche & "|" & System.Environment.UserName & "|" & "Abgeschlossen")
         Else
-            Form1.AddAuswertung(Now & "|" & Lektion.Title & "|" & Korrekte & "|" & Falsche & "|" & System.Environment.UserName & "|" & "Abgebrochen")
+            Form1.AddAuswertung(Now & "|" & Lektion.Name & "|" & Korrekte & "|" & Falsche & "|" & System.Environment.UserName & "|" & "Abgebrochen")
         End If
         ' MkDir throws if the folder exists; ignoring that lets the files below still be written.
         Try
-            MkDir(Form1.Dir & "\VocTrainor\Auswertungen\" & Endzeit.Day & "_" & Endzeit.Month & "_" & Endzeit.Year & "_" & Endzeit.Hour & "_" & Endzeit.Minute & "_" & Lektion.Title)
+            MkDir(Form1.Dir & "\VocTrainor\Auswertungen\" & Endzeit.Day & "_" & Endzeit.Month & "_" & Endzeit.Year & "_" & Endzeit.Hour & "_" & Endzeit.Minute & "_" & Lektion.Name)
         Catch ex As Exception
 
         End Try
         ' The folder name has minute resolution, so two sessions of one lesson in the same minute
         ' share a folder and overwrite its files.
-        Using sw As New IO.StreamWriter(Form1.Dir & "\VocTrainor\Auswertungen\" & Endzeit.Day & "_" & Endzeit.Month & "_" & Endzeit.Year & "_" & Endzeit.Hour & "_" & Endzeit.Minute & "_" & Lektion.Title & "\Lektion.ini")
-            sw.Write("Name: " & Lektion.Title & vbNewLine & "Sprache: " & Lektion.Sprache & vbNewLine & "Beschreibung: " & Lektion.Beschreibung & vbNewLine & "Anzahl der Vokabel: " & GanzeListe.Count)
+        Using sw As New IO.StreamWriter(Form1.Dir & "\VocTrainor\Auswertungen\" & Endzeit.Day & "_" & Endzeit.Month & "_" & Endzeit.Year & "_" & Endzeit.Hour & "_" & Endzeit.Minute & "_" & Lektion.Name & "\Lektion.ini")
+            sw.Write("Name: " & Lektion.Name & vbNewLine & "Sprache: " & Lektion.Sprache & vbNewLine & "Beschreibung: " & Lektion.Beschreibung & vbNewLine & "Anzahl der Vokabel: " & GanzeListe.Count)
         End Using
 
-        Using sw As New IO.StreamWriter(Form1.Dir & "\VocTrainor\Auswertungen\" & Endzeit.Day & "_" & Endzeit.Month & "_" & Endzeit.Year & "_" & Endzeit.Hour & "_" & Endzeit.Minute & "_" & Lektion.Title & "\Falsche.ini")
+        Using sw As New IO.StreamWriter(Form1.Dir & "\VocTrainor\Auswertungen\" & Endzeit.Day & "_" & Endzeit.Month & "_" & Endzeit.Year & "_" & Endzeit.Hour & "_" & Endzeit.Minute & "_" & Lektion.Name & "\Falsche.ini")
             Dim SB As New Text.StringBuilder
             For Each S As String In ListeFalsch
                 SB.AppendLine(S)
@@ -139,7 +139,7 @@ Public Class Abfrage2
             sw.Write(SB.ToString)
         End Using
 
-        Using sw As New IO.StreamWriter(Form1.Dir & "\VocTrainor\Auswertungen\" & Endzeit.Day & "_" & Endzeit.Month & "_" & Endzeit.Year & "_" & Endzeit.Hour & "_" & Endzeit.Minute & "_" & Lektion.Title & "\Abfrage.ini")
+        Using sw As New IO.StreamWriter(Form1.Dir & "\VocTrainor\Auswertungen\" & Endzeit.Day & "_" & Endzeit.Month & "_" & Endzeit.Year & "_" & Endzeit.Hour & "_" & Endzeit.Minute & "_" & Lektion.Name & "\Abfrage.ini")
             sw.Write("Korrekte: " & Korrekte & vbNewLine & "Falsche: " & Falsche & vbNewLine & "Startzeit: " & StartZeit & vbNewLine & "Endzeit: " & Endzeit & vbNewLine & "Benutzer: " & System.Environment.UserName)
         End Using
         ' The form closes only once Timer2 has slid it out.

@@ -159,7 +159,7 @@ Public Class Einstellungen
     End Sub
 
     Private Sub VtLinkLabel5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VtLinkLabel5.Click
-        Dim V As New VocTrainor_Online
+        Dim V As New Onlineinhalte
         V.Show()
     End Sub
 

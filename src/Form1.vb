@@ -298,6 +298,14 @@ Public Class Form1
         Form.ShowDialog()
     End Sub
 
+    ''' <summary>
+    ''' Adds the line of a finished or cancelled lesson to the list and saves it.
+    ''' </summary>
+    Sub AddAuswertung(ByVal Zeile As String)
+        VtAuswertungslistbox1.Items.Add(Zeile)
+        AuswertungenSpeichern()
+    End Sub
+
     Sub AuswertungenSpeichern()
         Dim Inhalt As New StringBuilder
         For i As Integer = 0 To VtAuswertungslistbox1.Items.Count - 1
@@ -371,7 +379,7 @@ Public Class Form1
     End Sub
 
 
-    Private Sub EntfernenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EntfernenToolStripMenuItem.Click
+    Friend Sub EntfernenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EntfernenToolStripMenuItem.Click
         If ListBox1.SelectedItems.Count > 0 Then
             Dim ALN As New Lektion
             ' With duplicate names the last match is removed. If none matches, Remove gets a fresh
@@ -637,7 +645,7 @@ Public Class Form1
     End Sub
 
     Private Sub VtLinkLabel5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VtLinkLabel5.Click
-        Dim Form As New VocTrainor_Online
+        Dim Form As New Onlineinhalte
         Form.Show()
     End Sub
 End Class

@@ -35,6 +35,8 @@ Public Class Notizen
     End Sub
 
     Private Sub RichTextBox1_TextChanged(sender As System.Object, e As System.EventArgs) Handles RichTextBox1.TextChanged
+        ' Mono raises TextChanged while InitializeComponent sets the text, before Form1 exists.
+        If Not RichTextBox1.IsHandleCreated Then Exit Sub
         If RichTextBox1.TextLength > 0 Then
             If RichTextBox1.Lines(RichTextBox1.GetLineFromCharIndex(RichTextBox1.SelectionStart)).StartsWith("-") And Not RichTextBox1.Lines(RichTextBox1.GetLineFromCharIndex(RichTextBox1.SelectionStart)).StartsWith("- ") Then
                 Dim pos = RichTextBox1.SelectionStart

@@ -61,7 +61,7 @@ Public Class OnlineinhalteLektion
             w.Write(x)
         End Using
         Dim lek As New Lektion
-        lek.Title = LektionName
+        lek.Name = LektionName
         ' Language and description come from the labels that Lade filled, not from the downloaded
         ' file.
         lek.Sprache = Label1.Text

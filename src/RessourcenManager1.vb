@@ -24,7 +24,7 @@ Public Class RessourcenManager1
         ImageList1.Images.Clear()
         ImageList2.Images.Clear()
         ' Folders are listed before files and shown in bold with the folder icon.
-        For Each Dir In IO.Directory.GetDirectories(Pfad)
+        For Each Dir As String In IO.Directory.GetDirectories(Pfad)
             Dim Info As New IO.DirectoryInfo(Dir)
             ImageList1.Images.Add(My.Resources.Ordner)
             ImageList2.Images.Add(My.Resources.Ordner)

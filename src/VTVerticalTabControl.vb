@@ -10,11 +10,11 @@ Public Class VTVerticalTabControl
     Public Property Hintergrund As Image
     Private SF As New StringFormat With {.Alignment = StringAlignment.Center,
                                          .LineAlignment = StringAlignment.Center}
-    <ComponentModel.Browsable(True)> Public Overrides Property ForeColor As Color = Color.Black
+    <System.ComponentModel.Browsable(True)> Public Overrides Property ForeColor As Color = Color.Black
     Private HoverTab As Integer = 0
     Private IsHover As Boolean = False
 
-    <ComponentModel.Browsable(True)>
+    <System.ComponentModel.Browsable(True)>
     Public Sub New()
         MyBase.New()
         Me.SetStyle(ControlStyles.UserPaint Or ControlStyles.ResizeRedraw Or ControlStyles.AllPaintingInWmPaint Or ControlStyles.DoubleBuffer, True) 'Doppelpufferung einschalten um das Flackern der Komponente beim Zeichnen der Einzelteile zu unterdrücken
