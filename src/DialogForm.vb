@@ -9,6 +9,7 @@ Public Class DialogForm
     Private IsOutOfScreen As Boolean = False 'Variable definiert ob das Formular ausserhalb der Arbeitsfeldes sichtbar ist (Ausserhalb nicht aufblenden)
 
     Public Sub New()
+        InitializeComponent()
 
         FormBorderStyle = Windows.Forms.FormBorderStyle.None
         Me.BackColor = Color.White

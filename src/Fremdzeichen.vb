@@ -10,7 +10,7 @@ Public Class Fremdzeichen
             Page.AutoScrollMargin = New Size(10, 10)
             ' The tab name is the file name up to its first dot, e.g. "Griechisch.ini" gives
             ' "Griechisch".
-            Page.Text = datei.Split("\"c).Last.Split("."c).First
+            Page.Text = datei.Split("\"c, "/"c).Last.Split("."c).First
             Page.BackColor = Color.White
 
             ' loc1 is per page and starts below the page title. loc is shared by all files, so
@@ -22,11 +22,11 @@ Public Class Fremdzeichen
             'Spezialzeichenname eingeben
             Dim seitenName As New Label
             seitenName.Location = New Point(10, 10)
-            seitenName.Text = datei.Split("\"c).Last.Split("."c).First
+            seitenName.Text = datei.Split("\"c, "/"c).Last.Split("."c).First
             seitenName.Font = New Font("Segoe UI Semibold", 9)
             Dim namen As New Label
             namen.Location = New Point(10, loc.Y)
-            namen.Text = datei.Split("\"c).Last.Split("."c).First
+            namen.Text = datei.Split("\"c, "/"c).Last.Split("."c).First
             namen.Font = New Font("Segoe UI Semibold", 9)
             ' Leaves 30 px for the set name before its buttons.
             loc.Y += 30

@@ -110,7 +110,7 @@ Public Class FremdzeichenBearbeiten
 
         For Each fremd As String In treffer
             ' "…\Spanisch.ini" becomes "Spanisch"; a name with a dot is cut at its first dot.
-            ComboBox1.Items.Add(fremd.Split("\").Last.Split(".").First)
+            ComboBox1.Items.Add(fremd.Split("\"c, "/"c).Last.Split(".").First)
         Next
 
     End Sub

@@ -128,12 +128,12 @@ Public Class Importmanager
         For Each it As String In CheckedListBox1.CheckedItems
             ' Only the part before the first dot is kept, so "C:\x\en.de.txt" becomes "en.ini" in
             ' the lesson folder. CopyFile throws if that file already exists.
-            Dim Dateiname As String = Form1.Dir & "\VocTrainor\Lektionen\" & it.Split("\").Last.Split(".").First & ".ini"
+            Dim Dateiname As String = Form1.Dir & "\VocTrainor\Lektionen\" & it.Split("\"c, "/"c).Last.Split(".").First & ".ini"
             My.Computer.FileSystem.CopyFile(it, Dateiname)
             Dim L As New Lektion
             ' This must match the file stem built for Dateiname, or the lesson will not find its
             ' file.
-            L.Name = it.Split("\").Last.Split(".").First
+            L.Name = it.Split("\"c, "/"c).Last.Split(".").First
             L.Sprache = ""
             L.Beschreibung = "Mit dem Importmanager importiert"
             Form1.Lektionen.Add(L)

@@ -3,8 +3,8 @@ Public Class Onlineinhalte
     Dim SucheNach As String = ""
 
     Private Sub Onlineinhalte_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' Only the value "T" allows loading; any other value closes the window.
-        If Settings.Load("Internetzugriff") = "T" Then
+        ' Loads only when internet access is allowed in Einstellungen; otherwise the window closes.
+        If My.Settings.Internetzugriff Then
             BackgroundWorker1.RunWorkerAsync()
         Else
             MessageBox.Show("Der Internetzugriff wurde in den Einstellungen verweigert. Aktiviere ihn, um die Onlineinhalte verwenden zu können.")

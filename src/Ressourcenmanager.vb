@@ -11,11 +11,11 @@ Public Class Ressourcenmanager
                 ImageList1.Images.Add(New Bitmap(fs))
                 fs.Dispose()
             End Using
-            ImageList1.Images.Add(Image.FromFile(f_e))
+            ImageList1.Images.Add(Image.FromFile(f_e.Replace("\", IO.Path.DirectorySeparatorChar)))
             Dim lvi As New ListViewItem
             ' The text is the bare file name; the open and delete handlers rebuild the full path
             ' from it.
-            lvi.Text = f_e.Split("\"c).Last
+            lvi.Text = f_e.Split("\"c, "/"c).Last
             ' Count - 1 is the index of the image added last in this pass.
             lvi.ImageIndex = ImageList1.Images.Count - 1
 
@@ -48,7 +48,7 @@ Public Class Ressourcenmanager
         If ofd.ShowDialog = Windows.Forms.DialogResult.OK Then
             ' Without overwrite, File.Copy throws when a file of that name already exists in the
             ' folder.
-            File.Copy(ofd.FileName, Form1.Dir & "\VocTrainor\Bilder\" & ofd.FileName.Split("\"c).Last)
+            File.Copy(ofd.FileName, Form1.Dir & "\VocTrainor\Bilder\" & ofd.FileName.Split("\"c, "/"c).Last)
         End If
         Laden()
     End Sub

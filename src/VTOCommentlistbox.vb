@@ -69,10 +69,10 @@ Public Class VTOCommentlistbox
                 ' Unselected items alternate colours by index. Odd rows get the darker fill with
                 ' white text.
                 If (e.Index Mod 2) = 0 Then
-                    .FillPath(New SolidBrush(ColorTranslator.FromHtml(Settings.Load("Farbe"))), RoundRectPath)
+                    .FillPath(New SolidBrush(My.Settings.Farbe), RoundRectPath)
                     .DrawString(Kommentar, New Font("Segoe UI", 10), Brushes.Black, (itemBounds.X) + 20, (itemBounds.Y) + 15 - CInt(.MeasureString(Kommentar, New Font("Segoe UI", 10)).Height / 2))
                 Else
-                    .FillPath(New SolidBrush(DunklereFarbe(ColorTranslator.FromHtml(Settings.Load("Farbe")))), RoundRectPath)
+                    .FillPath(New SolidBrush(DunklereFarbe(My.Settings.Farbe)), RoundRectPath)
                     .DrawString(Kommentar, New Font("Segoe UI", 10), Brushes.White, (itemBounds.X) + 20, (itemBounds.Y) + 15 - CInt(.MeasureString(Kommentar, New Font("Segoe UI", 10)).Height / 2))
                 End If
             End If

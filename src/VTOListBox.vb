@@ -36,7 +36,7 @@ Public Class VTOListBox
                 ' Even rows use a gradient from the theme colour to its darker variant. Odd rows
                 ' reverse it and use white text.
                 If e.Index Mod 2 = 0 Then
-                    .FillRectangle(New LinearGradientBrush(itemBounds, ColorTranslator.FromHtml(Settings.Load("Farbe")), DunklereFarbe(ColorTranslator.FromHtml(Settings.Load("Farbe"))), Drawing2D.LinearGradientMode.Horizontal), itemBounds) 'Hintergrund zeichnen
+                    .FillRectangle(New LinearGradientBrush(itemBounds, My.Settings.Farbe, DunklereFarbe(My.Settings.Farbe), Drawing2D.LinearGradientMode.Horizontal), itemBounds) 'Hintergrund zeichnen
                     .DrawString(Lektionsname, New Font("Segoe UI", 14, FontStyle.Bold), Brushes.Black, itemBounds.X + 5, itemBounds.Y) 'Lektionsname zeichnen
                     ' Labels start at x+6 and values at x+100, on rows y+25 and y+42 within the 60
                     ' px item.
@@ -49,7 +49,7 @@ Public Class VTOListBox
                     .DrawString("von:", New Font("Segoe UI", 10, FontStyle.Bold), Brushes.Black, CType(itemBounds.Right - .MeasureString("Von: " & Autor, New Font("Segoe UI", 10)).Width, Single), CType(itemBounds.Y + 2, Single))
                     .DrawString(Autor, New Font("Segoe UI", 10), Brushes.Black, CType(itemBounds.Right - .MeasureString(Autor, New Font("Segoe UI", 10)).Width, Single), CType(itemBounds.Y + 2, Single))
                 Else
-                    .FillRectangle(New LinearGradientBrush(itemBounds, DunklereFarbe(ColorTranslator.FromHtml(Settings.Load("Farbe"))), ColorTranslator.FromHtml(Settings.Load("Farbe")), Drawing2D.LinearGradientMode.Horizontal), itemBounds) 'Hintergrund zeichnen
+                    .FillRectangle(New LinearGradientBrush(itemBounds, DunklereFarbe(My.Settings.Farbe), My.Settings.Farbe, Drawing2D.LinearGradientMode.Horizontal), itemBounds) 'Hintergrund zeichnen
                     .DrawString(Lektionsname, New Font("Segoe UI", 14, FontStyle.Bold), Brushes.White, itemBounds.X + 5, itemBounds.Y) 'Lektionsname zeichnen
                     .DrawString("Sprache: ", New Font("Segoe UI", 10, FontStyle.Bold), Brushes.White, CType(itemBounds.X + 6, Single), CType(itemBounds.Y + 25, Single))
                     .DrawString(Sprache, New Font("Segoe UI", 10), Brushes.White, CType(itemBounds.X + 100, Single), CType(itemBounds.Y + 25, Single))
