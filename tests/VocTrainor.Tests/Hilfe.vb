@@ -66,6 +66,28 @@ Module Hilfe
         Return Texte
     End Function
 
+    ''' <summary>Runs Aktion, which opens a modal T; Bearbeiten is run on it once it is shown.</summary>
+    Sub ImDialog(Of T As Form)(Aktion As Action, Bearbeiten As Action(Of T))
+        Dim Uhr As New Timer With {.Interval = 30}
+        AddHandler Uhr.Tick, Sub()
+                                 Dim Dialog = Application.OpenForms.OfType(Of T).FirstOrDefault(Function(X) X.Visible)
+                                 If Dialog IsNot Nothing Then
+                                     Uhr.Stop()
+                                     Bearbeiten(Dialog)
+                                 End If
+                             End Sub
+        Uhr.Start()
+        Try
+            Aktion()
+        Finally
+            Uhr.Dispose()
+        End Try
+    End Sub
+
+    Sub Klick(Ziel As Control)
+        Auslösen(Ziel, "OnClick", EventArgs.Empty)
+    End Sub
+
     ''' <summary>Raises a protected input event (OnClick, OnKeyDown ...) on a control, as user input does.</summary>
     Sub Auslösen(Ziel As Control, Ereignis As String, Argumente As EventArgs)
         GetType(Control).GetMethod(Ereignis, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Ziel, {Argumente})
