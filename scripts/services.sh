@@ -12,7 +12,7 @@ $SUDO lpadmin -d PDF
 STUB_PORT=8780
 if ! (echo > /dev/tcp/127.0.0.1/$STUB_PORT) 2>/dev/null; then
   [ -f "$ROOT/stubs/OnlineServer/bin/Debug/OnlineServer.exe" ] || dotnet build -v q "$ROOT/stubs/OnlineServer/OnlineServer.vbproj"
-  nohup mono "$ROOT/stubs/OnlineServer/bin/Debug/OnlineServer.exe" >/tmp/voctrainor-onlineserver.log 2>&1 &
+  setsid nohup mono "$ROOT/stubs/OnlineServer/bin/Debug/OnlineServer.exe" >/tmp/voctrainor-onlineserver.log 2>&1 &
   sleep 2
 fi
 export http_proxy=http://127.0.0.1:$STUB_PORT

@@ -32,6 +32,8 @@ Public Class Onlineinhalte
             dataStream = response.GetResponseStream()
             Dim reader As New System.IO.StreamReader(dataStream)
             WRequest = reader.ReadToEnd()
+            ' Closing frees the connection; Mono keeps an unclosed empty reply's connection busy.
+            response.Close()
         Catch ex As Exception
 
         End Try

@@ -1,0 +1,77 @@
+Imports VocTrainor
+
+Public Class EinstellungenTests
+    Private ReadOnly Einstellung As Global.VocTrainor.My.MySettings = Global.VocTrainor.My.MySettings.Default
+
+    <Fact>
+    Sub Einstellungen_WerdenGespeichertUndWiederGelesen()
+        Dim F = NeuesForm1()
+        Try
+            Einstellung.Farbe = Color.Orange
+            Einstellung.Sound = False
+            F.TabControl1.SelectedIndex = 3
+            Dim E = F.TabPage5.Controls.OfType(Of Einstellungen).Single
+            Klick(E.VtControl1)
+            E.ComboBox1.SelectedIndex = 0
+            E.ComboBox2.SelectedIndex = 0
+            For I = 1 To 2
+                Auslösen(E.VtControl3, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+            Next
+            Einstellung.Reload()
+            Assert.Equal({True, True, True}, {Einstellung.Sound, Einstellung.Schnell, Einstellung.Internetzugriff})
+            Assert.Equal(Color.PaleGreen.ToArgb, Einstellung.Farbe.ToArgb)
+        Finally
+            Einstellung.Reset()
+        End Try
+    End Sub
+
+    <Fact>
+    Sub Notizen_WerdenMitPunktenGespeichert()
+        Dim F = NeuesForm1()
+        Auslösen(F.Panel1, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
+        Auslösen(F.Panel1, "OnMouseMove", New MouseEventArgs(MouseButtons.Left, 0, 5, -340, 0))
+        Auslösen(F.Panel1, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 5, -340, 0))
+        Dim N = F.Panel1.Controls.OfType(Of Notizen).Single
+        Do
+            Application.DoEvents()
+        Loop Until N.RichTextBox1.Visible
+        N.RichTextBox1.Text = "-Milch"
+        Assert.Equal("● Milch", File.ReadAllText(Datei(F, "Notizen.ini")))
+    End Sub
+
+    <Fact>
+    Sub Events_MeldungPlatzhalterUndReiter()
+        Dim F = NeuesForm1()
+        File.WriteAllLines(Datei(F, "Events.ini"), {"[TEST]set:Gruss:Servus", "[TEST]MSG:*Gruss *User", "[ANDERS]MSG:nein", "[TEST]SelectedTab:2"})
+        Assert.Equal({"Servus " & Environment.UserName}, Meldungen(Sub() Module1.EventAuslösen("test")))
+        Assert.Equal(2, F.TabControl1.SelectedIndex)
+    End Sub
+
+    <Fact>
+    Sub Fremdzeichen_SätzeWerdenGelistetGespeichertUndEingefügt()
+        Dim F = NeuesForm1()
+        File.WriteAllText(Datei(F, "Fremdzeichen\Spanisch.ini"), "áé")
+        Using B As New FremdzeichenBearbeiten
+            B.Show()
+            Assert.Equal({"Spanisch"}, B.ComboBox1.Items.Cast(Of String))
+            B.ComboBox1.SelectedIndex = 0
+            Assert.Equal("áé", B.TextBox1.Text)
+            B.TextBox1.Text = "áéñ"
+            Assert.Equal({"Erfolgreich gespeichert"}, Meldungen(Sub() B.Button1.PerformClick()))
+        End Using
+        Assert.Equal("áéñ", File.ReadAllText(Datei(F, "Fremdzeichen\Spanisch.ini")))
+
+        Dim L = Lektion(F, "Wort", "Spanisch", "Jahr|año")
+        Using Q As New frmAbfrage1 With {.Lektion = L}
+            Q.Show()
+            Q.TextBox1.Text = "a"
+            ImDialog(Of Fremdzeichen)(Sub() Klick(Q.VtLinkLabel1),
+                                      Sub(Z)
+                                          Dim Seite = Z.VtVerticalTabControl1.TabPages.Cast(Of TabPage).Single(Function(P) P.Text = "Spanisch")
+                                          Klick(Seite.Controls.OfType(Of Fremdzeichenbutton).Single(Function(K) K.Text = "ñ"))
+                                          Z.Button2.PerformClick()
+                                      End Sub)
+            Assert.Equal("añ", Q.TextBox1.Text)
+        End Using
+    End Sub
+End Class
