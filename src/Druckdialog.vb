@@ -133,6 +133,8 @@ Public Class Druckdialog
         VokabelIndex = 0
         SeitenIndex = 0
         ListeIndex = 0
+        ' Mono's preview leaves its preview controller on the document; print to the printer again.
+        PrintDocument1.PrintController = New PrintControllerWithStatusDialog(New StandardPrintController())
         PrintDocument1.Print()
     End Sub
 

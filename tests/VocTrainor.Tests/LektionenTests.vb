@@ -141,27 +141,43 @@ Public Class LektionenTests
     End Function
 
     <Fact>
-    Sub Drucken_LektionUndAuswertungslisteAufCupsDrucker()
+    Sub Drucken_LektionAufDenCupsDruckerUndSeitenumbrüche()
         Dim F = NeuesForm1()
-        Lektion(F, "Viele", "Englisch", Enumerable.Range(1, 30).Select(Function(I) "w" & I & "|W" & I).ToArray)
+        Dim Zeilen = Enumerable.Range(1, 30).Select(Function(I) "w" & I & "|W" & I).ToArray
+        Lektion(F, "Viele", "Englisch", Zeilen)
         F.ListBox1.SelectedItem = "Viele"
-        Dim LektionSeiten As Integer
+        Dim PdfOrdner = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
+        Dim PdfVorher = If(Directory.Exists(PdfOrdner), Directory.GetFiles(PdfOrdner).Length, 0)
         ImDialog(Of Druckdialog)(Sub() F.DruckenToolStripMenuItem.PerformClick(),
                                  Sub(D)
                                      Assert.Contains("PDF", D.ComboBox1.Items.Cast(Of String))
-                                     LektionSeiten = Seiten(D.PrintDocument1)
+                                     Warten(300)
+                                     D.Button1.PerformClick()
                                      D.Close()
                                  End Sub)
-        Assert.Equal(2, LektionSeiten)
+        ' The PDF queue of CUPS writes each printed job to ~/PDF.
+        Dim Ende = Now.AddSeconds(20)
+        Do Until Now > Ende OrElse (Directory.Exists(PdfOrdner) AndAlso Directory.GetFiles(PdfOrdner).Length > PdfVorher)
+            Warten(200)
+        Loop
+        Assert.True(Directory.GetFiles(PdfOrdner).Length > PdfVorher)
 
+        ' 28 words fit on a page, 7 evaluations.
+        Using D As New Druckdialog With {.Lektion = F.Lektionen(0)}
+            D.Vokabeln.AddRange(Zeilen)
+            Assert.Equal(2, Seiten(D.PrintDocument1))
+        End Using
         File.WriteAllLines(Datei(F, "Auswertungen.ini"), Enumerable.Range(1, 8).Select(Function(I) "1.1.2026 10:00:00|Viele|" & I & "|1|u|Abgeschlossen").ToArray)
         F.TabControl1.SelectedIndex = 4
-        Dim ListeSeiten As Integer
+        Dim Liste As List(Of String) = Nothing
         ImDialog(Of Druckdialog)(Sub() F.Button5.PerformClick(),
                                  Sub(D)
-                                     ListeSeiten = Seiten(D.PrintDocument1)
+                                     Liste = D.Liste
                                      D.Close()
                                  End Sub)
-        Assert.Equal(2, ListeSeiten)
+        Using D As New Druckdialog With {.DruckArt = "AuswertungListe"}
+            D.Liste.AddRange(Liste)
+            Assert.Equal(2, Seiten(D.PrintDocument1))
+        End Using
     End Sub
 End Class
