@@ -36,7 +36,7 @@ Public Class Ressourcenmanager
             Dim i As New InPut
             i.Point = vp.Point
             If i.ShowDialog = Windows.Forms.DialogResult.OK Then
-                vp.Image.Save(Form1.Dir & "\VocTrainor\Bilder\" & i.Text & ".png")
+                vp.Image.Save((Form1.Dir & "\VocTrainor\Bilder\" & i.Text & ".png").Replace("\", IO.Path.DirectorySeparatorChar))
             End If
             Laden()
         End If

@@ -74,4 +74,33 @@ Public Class EinstellungenTests
             Assert.Equal("añ", Q.TextBox1.Text)
         End Using
     End Sub
+
+    <Fact>
+    Sub Ressourcenmanager_ListetZeichnetUndLöschtBilder()
+        Dim F = NeuesForm1()
+        Using Bild As New Bitmap(10, 10)
+            Bild.Save(Datei(F, "Bilder/Haus.png"))
+        End Using
+        Using R As New Ressourcenmanager
+            R.Show()
+            Assert.Equal({"Haus.png"}, R.ListView1.Items.Cast(Of ListViewItem).Select(Function(I) I.Text))
+            ImDialog(Of InPut)(Sub() ImDialog(Of VokabelPaint)(Sub() Klick(R.VtLinkLabel2),
+                                                               Sub(Malen)
+                                                                   For Each X In {10, 60}
+                                                                       Auslösen(Malen.PictureBox1, "OnMouseMove", New MouseEventArgs(MouseButtons.Left, 0, X, X, 0))
+                                                                   Next
+                                                                   Malen.Button2.PerformClick()
+                                                               End Sub),
+                               Sub(Name)
+                                   Name.TextBox1.Text = "Baum"
+                                   Name.Button1.PerformClick()
+                               End Sub)
+            Assert.Equal({"Baum.png", "Haus.png"}, R.ListView1.Items.Cast(Of ListViewItem).Select(Function(I) I.Text).OrderBy(Function(T) T))
+            Assert.Equal(Color.Black.ToArgb, New Bitmap(Datei(F, "Bilder/Baum.png")).GetPixel(35, 35).ToArgb)
+            R.ListView1.Items.Cast(Of ListViewItem).First(Function(I) I.Text = "Haus.png").Selected = True
+            Taste(R.ListView1, Keys.Delete)
+            Assert.Equal({"Baum.png"}, R.ListView1.Items.Cast(Of ListViewItem).Select(Function(I) I.Text))
+        End Using
+        Assert.False(File.Exists(Datei(F, "Bilder/Haus.png")))
+    End Sub
 End Class
