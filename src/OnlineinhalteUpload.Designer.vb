@@ -75,7 +75,7 @@ Partial Class OnlineinhalteUpload
         Me.MaximizeBox = False
         Me.MinimizeBox = False
         Me.Name = "OnlineinhalteUpload"
-        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "Lektion hochladen - VocTrainor Onlineinhalte"
         Me.ResumeLayout(False)
         Me.PerformLayout()
