@@ -6,7 +6,8 @@ if [ -z "$DISPLAY" ]; then
   export DISPLAY=:99
   pgrep -f "Xvfb :99" >/dev/null || { Xvfb :99 -screen 0 1280x1024x24 >/dev/null 2>&1 & sleep 2; }
 fi
-pgrep -x cupsd >/dev/null || { $SUDO cupsd; sleep 2; }
+pgrep -x cupsd >/dev/null || $SUDO cupsd
+for i in $(seq 20); do lpstat -r 2>/dev/null | grep -q "is running" && break; sleep 0.5; done
 lpstat -p PDF >/dev/null 2>&1 || $SUDO lpadmin -p PDF -v cups-pdf:/ -m lsb/usr/cups-pdf/CUPS-PDF_opt.ppd -E 2>/dev/null
 $SUDO lpadmin -d PDF
 STUB_PORT=8780
