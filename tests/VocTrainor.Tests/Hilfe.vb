@@ -41,6 +41,18 @@ Module Hilfe
         Return F.Lektionen.First(Function(L) L.Name = Name)
     End Function
 
+    ''' <summary>Runs Aktion while a timer calls Tick every 30 ms from inside its modal loops.</summary>
+    Private Sub MitUhr(Aktion As Action, Tick As Action(Of Timer))
+        Dim Uhr As New Timer With {.Interval = 30}
+        AddHandler Uhr.Tick, Sub() Tick(Uhr)
+        Uhr.Start()
+        Try
+            Aktion()
+        Finally
+            Uhr.Dispose()
+        End Try
+    End Sub
+
     ''' <summary>
     ''' Runs Aktion; every message box it opens is recorded and answered with Antwort. Returns
     ''' the texts of the boxes.
@@ -48,40 +60,26 @@ Module Hilfe
     Function Meldungen(Aktion As Action, Optional Antwort As DialogResult = DialogResult.OK) As List(Of String)
         Dim Texte As New List(Of String)
         Dim Erledigt As New HashSet(Of Form)
-        Dim Uhr As New Timer With {.Interval = 30}
-        AddHandler Uhr.Tick, Sub()
-                                 For Each Box In Application.OpenForms.Cast(Of Form).Where(Function(X) X.GetType.Name = "MessageBoxForm").ToList
-                                     If Erledigt.Add(Box) Then
-                                         Texte.Add(CStr(Box.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Box)))
-                                         Box.DialogResult = Antwort
-                                     End If
-                                 Next
-                             End Sub
-        Uhr.Start()
-        Try
-            Aktion()
-        Finally
-            Uhr.Dispose()
-        End Try
+        MitUhr(Aktion, Sub(Uhr)
+                           For Each Box In Application.OpenForms.Cast(Of Form).Where(Function(X) X.GetType.Name = "MessageBoxForm").ToList
+                               If Erledigt.Add(Box) Then
+                                   Texte.Add(CStr(Box.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Box)))
+                                   Box.DialogResult = Antwort
+                               End If
+                           Next
+                       End Sub)
         Return Texte
     End Function
 
     ''' <summary>Runs Aktion, which opens a modal T; Bearbeiten is run on it once it is shown.</summary>
     Sub ImDialog(Of T As Form)(Aktion As Action, Bearbeiten As Action(Of T))
-        Dim Uhr As New Timer With {.Interval = 30}
-        AddHandler Uhr.Tick, Sub()
-                                 Dim Dialog = Application.OpenForms.OfType(Of T).FirstOrDefault(Function(X) X.Visible)
-                                 If Dialog IsNot Nothing Then
-                                     Uhr.Stop()
-                                     Bearbeiten(Dialog)
-                                 End If
-                             End Sub
-        Uhr.Start()
-        Try
-            Aktion()
-        Finally
-            Uhr.Dispose()
-        End Try
+        MitUhr(Aktion, Sub(Uhr)
+                           Dim Dialog = Application.OpenForms.OfType(Of T).FirstOrDefault(Function(X) X.Visible)
+                           If Dialog IsNot Nothing Then
+                               Uhr.Stop()
+                               Bearbeiten(Dialog)
+                           End If
+                       End Sub)
     End Sub
 
     Sub Klick(Ziel As Control)
