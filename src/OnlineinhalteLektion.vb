@@ -66,6 +66,7 @@ Public Class OnlineinhalteLektion
         ' file.
         lek.Sprache = Label1.Text
         lek.Beschreibung = Label2.Text
+        Form1.Lektionen.RemoveAll(Function(l) l.Name = LektionName)
         Form1.Lektionen.Add(lek)
         Form1.LektionenSpeichern()
         Form1.LektionenLaden()

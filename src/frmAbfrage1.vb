@@ -93,8 +93,8 @@ Public Class frmAbfrage1
     Sub Schließen()
         Dim Diagramm As New Diagramm
 
-        Diagramm.Wert1 = VtPieChart1.Wert1
-        Diagramm.Wert2 = VtPieChart1.Wert2
+        Diagramm.Wert1 = Korrekte
+        Diagramm.Wert2 = Falsche
 
         Diagramm.Show()
 

@@ -7,13 +7,21 @@ Public Class EinstellungenTests
     Sub Einstellungen_WerdenGespeichertUndWiederGelesen()
         Dim F = NeuesForm1()
         Try
-            Einstellung.Farbe = Color.Orange
-            Einstellung.Sound = False
+            ' Fresh settings: no user.config (Mono keeps it in LocalApplicationData/<Firma>/VocTrainor.Tests_<Nachweis>/).
+            Dim Daten = Environment.GetFolderPath(Environment.SpecialFolder.LocalApplicationData)
+            For Each Ordner In Directory.GetDirectories(Daten).SelectMany(Function(D) Directory.GetDirectories(D, "VocTrainor.Tests_*"))
+                Directory.Delete(Ordner, True)
+            Next
+            Einstellung.Reload()
             F.TabControl1.SelectedIndex = 3
             Dim E = F.TabPage5.Controls.OfType(Of Einstellungen).Single
+            E.ComboBox2.SelectedIndex = 0
+            Einstellung.Reload()
+            ' Farbe and Sound were only read before each save: they keep their defaults.
+            Assert.Equal(Color.Orange.ToArgb, Einstellung.Farbe.ToArgb)
+            Assert.False(Einstellung.Sound)
             Klick(E.VtControl1)
             E.ComboBox1.SelectedIndex = 0
-            E.ComboBox2.SelectedIndex = 0
             For I = 1 To 2
                 Auslösen(E.VtControl3, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
             Next
@@ -45,6 +53,11 @@ Public Class EinstellungenTests
         File.WriteAllLines(Datei(F, "Events.ini"), {"[TEST]set:Gruss:Servus", "[TEST]MSG:*Gruss *User", "[ANDERS]MSG:nein", "[TEST]SelectedTab:2"})
         Assert.Equal({"Servus " & Environment.UserName}, Meldungen(Sub() Module1.EventAuslösen("test")))
         Assert.Equal(2, F.TabControl1.SelectedIndex)
+        ' At start the program raises [STARTUP] and the event of the day, e.g. [15.12.].
+        Dim Morgen = Now.AddDays(1)
+        File.WriteAllLines(Datei(F, "Events.ini"), {"[" & Now.Day & "." & Now.Month & ".]MSG:Heute", "[" & Morgen.Day & "." & Morgen.Month & ".]MSG:Morgen"})
+        Dim Start = GetType(ApplicationServices.WindowsFormsApplicationBase).GetMethod("OnStartup", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Assert.Equal({"Heute"}, Meldungen(Sub() Start.Invoke(Global.VocTrainor.My.MyProject.Application, {New ApplicationServices.StartupEventArgs(New ObjectModel.ReadOnlyCollection(Of String)({}))})))
     End Sub
 
     <Fact>

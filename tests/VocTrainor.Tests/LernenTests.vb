@@ -29,6 +29,9 @@ Public Class LernenTests
         Assert.Equal("2 Korrekte", Q.Label6.Text)
         Dim Zeile = File.ReadAllLines(Datei(F, "Auswertungen.ini")).Single.Split("|")
         Assert.Equal({"Zahlen", "2", "1", Environment.UserName, "Abgeschlossen"}, Zeile.Skip(1))
+        Using D = Application.OpenForms.OfType(Of Diagramm).Last
+            Assert.Equal({2, 1}, {D.Wert1, D.Wert2})
+        End Using
     End Sub
 
     <Fact>

@@ -38,8 +38,7 @@ Public Class OnlineTests
                 Assert.Empty(Fenster.VtoListBox1.Items)
             End Using
 
-            File.Delete(Datei(F, "Lektionen\" & Name & ".ini"))
-            F.Lektionen.Clear()
+            File.WriteAllLines(Datei(F, "Lektionen\" & Name & ".ini"), {"alt|alt"})
             Using Seite As New OnlineinhalteLektion With {.LektionName = Name}
                 Seite.Show()
                 Fertig(Seite.BackgroundWorker1)
@@ -48,7 +47,7 @@ Public Class OnlineTests
                 Assert.Equal({"Dein Kommentar wurde gespeichert."}, Meldungen(Sub() Seite.Button1.PerformClick()))
                 Fertig(Seite.BackgroundWorker1)
                 Assert.EndsWith("Gute Lektion", Seite.VtoCommentlistbox1.Items.Cast(Of String).Single)
-                Seite.Button2.PerformClick()
+                Assert.Equal({"""" & Name & """ existiert bereits. Willst du diese Lektion ersetzen?"}, Meldungen(Sub() Seite.Button2.PerformClick(), DialogResult.Yes))
             End Using
             Assert.Equal({"dog|Hund", "cat|Katze"}, File.ReadAllLines(Datei(F, "Lektionen\" & Name & ".ini")))
             Assert.Equal(Name & "|Beschreibung von " & Name & "|Englisch", File.ReadAllLines(Datei(F, "Lektionen.ini")).Single)
