@@ -3,11 +3,11 @@ Namespace My
     Partial Friend Class MyApplication
 
         Private Sub MyApplication_Startup(sender As Object, e As ApplicationServices.StartupEventArgs) Handles Me.Startup
-            ' Mono's application framework does not raise UnhandledException for exceptions in
-            ' event handlers; they arrive as Application.ThreadException.
             ' My.Application is per thread: read My.Settings here first, so that its auto-save joins
             ' this application's Shutdown and not a worker thread's (Form1's BackgroundWorker).
             Dim Einstellungen = My.Settings
+            ' Mono's application framework does not raise UnhandledException for exceptions in
+            ' event handlers; they arrive as Application.ThreadException.
             AddHandler Windows.Forms.Application.ThreadException, Sub(s, a) MyApplication_UnhandledException(s, New ApplicationServices.UnhandledExceptionEventArgs(True, a.Exception))
             ' [STARTUP] in Events.ini: "sobald VocTrainor geöffnet wird"; then the event of the day, e.g. [15.12.].
             EventAuslösen("startup")
