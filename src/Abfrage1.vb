@@ -83,6 +83,8 @@ Public Class Abfrage1
     End Sub
 
     Private Sub VtZurück1_Click(sender As Object, e As EventArgs) Handles VtZurück1.Click
+        ' During the slide-out the lesson is already closed and logged.
+        If Timer2.Enabled Then Exit Sub
         Schließen(False)
     End Sub
     Public Sub Schließen(Abgeschlossen As Boolean)
@@ -132,7 +134,9 @@ Public Class Abfrage1
     End Sub
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         ' In VB, a String compared with Nothing equals "". So an empty box skips the check, but
-        ' the pie chart and the text box below are still updated.
+        ' the pie chart and the text box below are still updated. During the slide-out the lesson
+        ' is already closed and logged.
+        If Timer2.Enabled Then Exit Sub
         If TextBox1.Text <> Nothing Then
             ' This is an exact, case- and accent-sensitive comparison; spaces count.
             If TextBox1.Text = Richtiges Then

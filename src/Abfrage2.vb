@@ -1,4 +1,4 @@
-Public Class Abfrage2
+﻿Public Class Abfrage2
     Public Property Lektion As Lektion
     Dim Korrekte As Integer = 0
     Dim Falsche As Integer = 0
@@ -51,7 +51,7 @@ Public Class Abfrage2
             Label4.Text = "Noch " & Liste.Count.ToString & " Vokabeln"
 
             Dim y As Integer = 0
-            Dim Zeile As Integer = Random.Next(1, 7)
+            Dim Zeile As Integer = Random.Next(1, 8)
 
             For i As Integer = 1 To 7
 
@@ -102,6 +102,7 @@ Public Class Abfrage2
             End If
         Else
             Label7.Text = "Falsch - Richtig wäre """ & Richtiges & """"
+            ListeFalsch.Add(Label1.Text & "|" & Richtiges)
             Label7.ForeColor = Color.Red
             Falsche += 1
             Label5.Text = Falsche & " Falsche"
@@ -177,6 +178,8 @@ Public Class Abfrage2
     End Sub
 
     Private Sub VtZurück1_Click(sender As Object, e As EventArgs) Handles VtZurück1.Click
+        ' During the slide-out the lesson is already closed and logged.
+        If Timer2.Enabled Then Exit Sub
         Schließen(False)
     End Sub
 End Class

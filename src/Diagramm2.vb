@@ -32,8 +32,8 @@ Public Class Diagramm2
             g.DrawString((i * 10).ToString + " %", Font, Brushes.Gray, 0, Me.Height - i * CInt(Me.Height / 10))
         Next
 
-        ' An empty Liste shows a message instead. Nothing throws here.
-        If Liste.Count = 0 Then
+        ' An empty or unset Liste shows a message instead.
+        If String.IsNullOrEmpty(Liste) Then
             Dim sf As New StringFormat With {.Alignment = StringAlignment.Center, .LineAlignment = StringAlignment.Center}
             e.Graphics.DrawString("Es sind noch keine Daten vorhanden", New Font("Consolas", 12), New SolidBrush(Color.Black), Me.ClientRectangle, sf)
             Exit Sub

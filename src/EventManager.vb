@@ -119,7 +119,9 @@ Public Class EventManager
             End If
 
             'Variablen-Stuff
-            If .Text.Substring(.GetLineFromCharIndex(.SelectionStart), .SelectionStart - .GetLineFromCharIndex(.SelectionStart)).Contains(":") OrElse .Text.Substring(.GetLineFromCharIndex(.SelectionStart - .GetLineFromCharIndex(.SelectionStart)), .SelectionStart).Contains("\") Then
+            ' The current line up to the caret.
+            Dim Zeile As String = .Text.Substring(.GetFirstCharIndexFromLine(.GetLineFromCharIndex(.SelectionStart)), .SelectionStart - .GetFirstCharIndexFromLine(.GetLineFromCharIndex(.SelectionStart)))
+            If Zeile.Contains(":") OrElse Zeile.Contains("\") Then
                 ListBox1.Items.Add("VARIABLE|*")
                 ListBox1.Items.Add("VARIABLE|*Date")
                 ListBox1.Items.Add("VARIABLE|*User")
@@ -179,7 +181,7 @@ Public Class EventManager
     Private Sub ListBox1_Click(sender As Object, e As EventArgs) Handles ListBox1.Click
         Try
             If ListBox1.SelectedItems.Count > 0 Then
-                Dim cursor As Integer = RichTextBox1.SelectionStart + ListBox1.SelectedItem.ToString.Length
+                Dim cursor As Integer = RichTextBox1.SelectionStart + ListBox1.SelectedItem.ToString.Split("|").Last.Length
                 Dim addtext As String = ListBox1.SelectedItem.ToString.Split("|").Last
                 RichTextBox1.Text = RichTextBox1.Text.Substring(0, RichTextBox1.SelectionStart) & addtext & RichTextBox1.Text.Substring(RichTextBox1.SelectionStart)
                 ' For "[LECTIONOPEN=]" the caret moves back one place, so the lesson name goes

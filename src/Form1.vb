@@ -104,19 +104,20 @@ Public Class Form1
     End Sub
 
     Private Sub BackgroundWorker1_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
-        ' DoWork runs on a worker thread and sets controls directly below; this turns off the
-        ' cross-thread check that would otherwise throw there.
-        Control.CheckForIllegalCrossThreadCalls = False
-        ZeichnenSuchenBild()
-        VTStatusBarLabel4.Text = My.Application.Info.AssemblyName & " " & My.Application.Info.Version.ToString
-        Label3.Text = "Willkommen " & Environment.UserName & "!"
+        ' DoWork runs on a worker thread, so the steps below that set controls or show a form run
+        ' on the form's thread through Invoke.
+        Invoke(New MethodInvoker(AddressOf ZeichnenSuchenBild))
+        Invoke(Sub() VTStatusBarLabel4.Text = My.Application.Info.AssemblyName & " " & My.Application.Info.Version.ToString)
+        Invoke(Sub() Label3.Text = "Willkommen " & Environment.UserName & "!")
         '-----
         Try
             ' MkDir throws when the folder exists, so the changelog and the default Sprachen.ini
             ' happen only on the first start.
             MkDir(Dir & "\VocTrainor")
-            Dim Form As New AboutChangelog
-            Form.ShowDialog()
+            Invoke(Sub()
+                       Dim Form As New AboutChangelog
+                       Form.ShowDialog()
+                   End Sub)
             Dim Inhalt As New StringBuilder
             Inhalt.AppendLine("Englisch")
             Inhalt.AppendLine("Spanisch")
@@ -143,24 +144,30 @@ Public Class Form1
         Catch ex As Exception
         End Try
         ' Lektionen must be loaded before the recent list, which checks names against it.
-        AuswertungenLaden()
-        Lektionen = LektionenLaden()
-        ZuletztGeöffnetLaden()
+        Invoke(New MethodInvoker(AddressOf AuswertungenLaden))
+        Invoke(Sub() Lektionen = LektionenLaden())
+        Invoke(New MethodInvoker(AddressOf ZuletztGeöffnetLaden))
         NewsLaden()
     End Sub
 
+    ''' <summary>
+    ''' The download may run on the start worker; the labels are set on the form's thread.
+    ''' </summary>
     Sub NewsLaden()
         If My.Settings.Internetzugriff = True Then
             Dim Client As New WebClient
             Client.Encoding = Encoding.UTF8
             Try
-                Label4.Text = "Neues:"
-                Label5.Text = Client.DownloadString("http://news.example/news.txt")
+                Dim Neues As String = Client.DownloadString("http://news.example/news.txt")
+                Invoke(Sub()
+                           Label4.Text = "Neues:"
+                           Label5.Text = Neues
+                       End Sub)
             Catch ex As Exception
-                TippLaden()
+                Invoke(New MethodInvoker(AddressOf TippLaden))
             End Try
         Else
-            TippLaden()
+            Invoke(New MethodInvoker(AddressOf TippLaden))
         End If
     End Sub
 
@@ -419,11 +426,13 @@ Public Class Form1
     Private Sub ContextMenuStrip1_Opening(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles ContextMenuStrip1.Opening
         If ListBox1.SelectedItems.Count = 0 Then
             ÖffnenToolStripMenuItem.Enabled = False
+            DruckenToolStripMenuItem.Enabled = False
             EntfernenToolStripMenuItem.Enabled = False
             ExternÖffnenToolStripMenuItem.Enabled = False
             Exit Sub
         End If
         ÖffnenToolStripMenuItem.Enabled = True
+        DruckenToolStripMenuItem.Enabled = True
         EntfernenToolStripMenuItem.Enabled = True
         ExternÖffnenToolStripMenuItem.Enabled = True
     End Sub

@@ -38,7 +38,7 @@ Public Class Fremdzeichen
 
             Using stream As New IO.StreamReader(datei, System.Text.Encoding.UTF8)
                 'Zeichen einlesen
-                Dim Werte As String = stream.ReadLine
+                Dim Werte As String = If(stream.ReadLine, "")
                 For Each Zeichen As Char In Werte
                     'Button der Seite hinzufügen
                     Dim buttonSeite As New Fremdzeichenbutton()

@@ -12,7 +12,8 @@ Public Class Importmanager
         End If
         Timer1.Start()
         Panel1.Top = 170
-        BackgroundWorker1.RunWorkerAsync()
+        ' A click while a search is still running leaves that search going.
+        If Not BackgroundWorker1.IsBusy Then BackgroundWorker1.RunWorkerAsync()
     End Sub
 
     Private Sub Timer1_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer1.Tick
@@ -34,23 +35,23 @@ Public Class Importmanager
     End Sub
 
     Private Sub BackgroundWorker1_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
-        Control.CheckForIllegalCrossThreadCalls = False
-        ' An empty Suchordner means searching every drive, first for .txt, then all drives again
-        ' for .ini.
+        ' This runs on a worker thread, so controls are set on the form's thread through Invoke. An
+        ' empty Suchordner means searching every drive, first for .txt, then all drives again for
+        ' .ini.
         If Suchordner = "" Then
             For Each di As DriveInfo In DriveInfo.GetDrives
-                Label5.Text = ".TXT in " & di.Name & " gesucht"
+                Invoke(Sub() Label5.Text = ".TXT in " & di.Name & " gesucht")
                 Suche(New DirectoryInfo(di.Name), ".txt")
             Next
             For Each di As DriveInfo In DriveInfo.GetDrives
-                Label5.Text = ".INI in " & di.Name & " gesucht"
+                Invoke(Sub() Label5.Text = ".INI in " & di.Name & " gesucht")
                 Suche(New DirectoryInfo(di.Name), ".ini")
             Next
         Else
             Suche(New DirectoryInfo(Suchordner), ".txt")
             Suche(New DirectoryInfo(Suchordner), ".ini")
         End If
-        Label5.Text = "Fertig"
+        Invoke(Sub() Label5.Text = "Fertig")
     End Sub
 
     Sub Suche(ByVal DI As DirectoryInfo, ByVal EndsWith As String)
@@ -72,22 +73,22 @@ Public Class Importmanager
                             End While
                         End Using
                         If isEligable Then
-                            CheckedListBox1.Items.Add(dateien.DirectoryName & "\" & dateien.Name)
+                            Invoke(Sub() CheckedListBox1.Items.Add(dateien.DirectoryName & "\" & dateien.Name))
                         End If
                     End If
                 Next
                 For Each ordner As DirectoryInfo In DI.GetDirectories
-                    Label5.Text = ".TXT in " & ordner.Name & " gesucht"
+                    Invoke(Sub() Label5.Text = ".TXT in " & ordner.Name & " gesucht")
                     Suche(ordner, EndsWith)
                 Next
             Catch ex As Exception
                 ' The catch sits inside each recursive call, so an unreadable folder loses only
                 ' its own remaining files and subfolders, and the search goes on with its
                 ' siblings.
-                Label5.Text = "Error bei " & DI.Name & "!"
+                Invoke(Sub() Label5.Text = "Error bei " & DI.Name & "!")
             End Try
         Else
-            Me.DialogResult = Windows.Forms.DialogResult.Cancel
+            Invoke(Sub() Me.DialogResult = Windows.Forms.DialogResult.Cancel)
         End If
     End Sub
 
@@ -127,15 +128,17 @@ Public Class Importmanager
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         For Each it As String In CheckedListBox1.CheckedItems
             ' Only the part before the first dot is kept, so "C:\x\en.de.txt" becomes "en.ini" in
-            ' the lesson folder. CopyFile throws if that file already exists.
+            ' the lesson folder. An existing file of that name is replaced only when the user agrees.
             Dim Dateiname As String = Form1.Dir & "\VocTrainor\Lektionen\" & it.Split("\"c, "/"c).Last.Split(".").First & ".ini"
-            My.Computer.FileSystem.CopyFile(it, Dateiname)
+            If File.Exists(Dateiname) AndAlso MessageBox.Show(Chr(34) & it.Split("\"c, "/"c).Last.Split(".").First & Chr(34) & " existiert bereits. Willst du diese Lektion ersetzen?", "Importmanager", MessageBoxButtons.YesNo) <> Windows.Forms.DialogResult.Yes Then Continue For
+            My.Computer.FileSystem.CopyFile(it, Dateiname, True)
             Dim L As New Lektion
             ' This must match the file stem built for Dateiname, or the lesson will not find its
             ' file.
             L.Name = it.Split("\"c, "/"c).Last.Split(".").First
             L.Sprache = ""
             L.Beschreibung = "Mit dem Importmanager importiert"
+            Form1.Lektionen.RemoveAll(Function(X) X.Name = L.Name)
             Form1.Lektionen.Add(L)
             Form1.LektionenSpeichern()
             Form1.LektionenLaden()

@@ -40,6 +40,13 @@ Public Class Memory
         ' This local hides the AktuellesItem property.
         Dim AktuellesItem As String = ""
 
+        ' A lesson without words has no cards to deal; the game slides out again.
+        If Liste.Count = 0 Then
+            Timer1.Stop()
+            MessageBox.Show("Diese Lektion enthält noch keine Vokabeln.", "VocTrainor")
+            Timer3.Start()
+            Exit Sub
+        End If
         ' Each blank card takes the left part of a random line and the next card its right part.
         ' Lines are drawn with replacement, so pairs can repeat.
         For Each ctrl As Control In Me.Controls

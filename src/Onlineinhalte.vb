@@ -14,7 +14,7 @@ Public Class Onlineinhalte
 
     ''' <summary>
     ''' Command and parameters travel only in the query string; the POST body is empty. Any
-    ''' exception is swallowed, so the caller gets Nothing.
+    ''' exception is swallowed, so the caller gets an empty reply.
     ''' </summary>
     Function WRequest(ByVal Command As String, ByVal Information As String, Information2 As String) As String
         Try
@@ -35,7 +35,7 @@ Public Class Onlineinhalte
             ' Closing frees the connection; Mono keeps an unclosed empty reply's connection busy.
             response.Close()
         Catch ex As Exception
-
+            WRequest = ""
         End Try
     End Function
 
@@ -45,11 +45,10 @@ Public Class Onlineinhalte
     End Sub
 
     Private Sub BackgroundWorker1_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
-        ' This and the following steps run on the worker thread but touch controls directly, so
-        ' the cross-thread check is switched off first.
-        Control.CheckForIllegalCrossThreadCalls = False
-        VtLade1.Visible = True
-        VtoListBox1.Items.Clear()
+        ' This and the following steps run on the worker thread, so controls are set on the form's
+        ' thread through Invoke.
+        Invoke(Sub() VtLade1.Visible = True)
+        Invoke(Sub() VtoListBox1.Items.Clear())
         Dim Lektionen As String = WRequest("lektionen", SucheNach, "")
 
         For Each a As String In Lektionen.Split("|")
@@ -64,12 +63,12 @@ Public Class Onlineinhalte
                 Dim Zeit As String = Artikel.Split(",")(0)
                 ' Each item is stored as "name|rating|uploader|time"; the click handler reads the
                 ' name from the first field.
-                VtoListBox1.Items.Add(a & "|" & Bewertung & "|" & Uploader & "|" & Zeit)
+                Invoke(Sub() VtoListBox1.Items.Add(a & "|" & Bewertung & "|" & Uploader & "|" & Zeit))
             End If
 
         Next
 
-        VtLade1.Visible = False
+        Invoke(Sub() VtLade1.Visible = False)
     End Sub
 
     Private Sub VtoListBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VtoListBox1.Click
@@ -84,7 +83,7 @@ Public Class Onlineinhalte
 
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
-        SucheNach = TextBox1.Text
+        SucheNach = Uri.EscapeDataString(TextBox1.Text)
         ' A search made while a load is still running is dropped, because RunWorkerAsync throws if
         ' the worker is busy.
         If Not BackgroundWorker1.IsBusy Then

@@ -3,37 +3,45 @@ Imports System.Net
 
 Public Class OnlineinhalteLektion
     Public Property LektionName As String = ""
+    ''' <summary>
+    ''' Runs on the worker thread: the requests stay there, and controls are set on the form's
+    ''' thread through Invoke.
+    ''' </summary>
     Public Sub Lade()
-        VtLade1.Visible = True
+        Invoke(Sub() VtLade1.Visible = True)
         Try
-            Label4.Text = LektionName
+            Invoke(Sub() Label4.Text = LektionName)
             Dim x = Onlineinhalte.WRequest("kommentare", LektionName, "")
-            VtoCommentlistbox1.Items.Clear()
-            For Each s As String In x.Split("|")
-                ' Skips the empty or one-character pieces around separators.
-                If s.Trim.Length > 1 Then
-                    VtoCommentlistbox1.Items.Add(s)
-                End If
-            Next
-            TextBox1.Text = ""
+            Invoke(Sub()
+                       VtoCommentlistbox1.Items.Clear()
+                       For Each s As String In x.Split("|")
+                           ' Skips the empty or one-character pieces around separators.
+                           If s.Trim.Length > 1 Then
+                               VtoCommentlistbox1.Items.Add(s)
+                           End If
+                       Next
+                       TextBox1.Text = ""
+                   End Sub)
             Dim q = Onlineinhalte.WRequest("info", LektionName, "")
             ' The info reply splits on "|". Part 1 holds uploader, language and description,
             ' separated by commas, and part 2 holds the date. A shorter reply throws, and the
             ' labels keep their previous text.
             Dim e = q.Split("|")(1)
-            Label1.Text = e.Split(",")(1)
-            Label2.Text = e.Split(",")(2)
-            Label3.Text = "hochgeladen von 👤" & e.Split(",")(0) & Chr(13) & Chr(10) & "am " & q.Split("|")(2)
+            Invoke(Sub()
+                       Label1.Text = e.Split(",")(1)
+                       Label2.Text = e.Split(",")(2)
+                       Label3.Text = "hochgeladen von 👤" & e.Split(",")(0) & Chr(13) & Chr(10) & "am " & q.Split("|")(2)
+                   End Sub)
             ' The picture is looked up by language, not by lesson.
             Dim bild = DateiIn(Form1.Dir & "\VocTrainor\Bilder\", e.Split(",")(1) & ".png")
             If IO.File.Exists(bild) Then
-                PictureBox1.Image = Image.FromFile(bild)
+                Invoke(Sub() PictureBox1.Image = Image.FromFile(bild))
             End If
         Catch ex As Exception
 
         End Try
         ' Runs after a failure too, because the catch swallows it.
-        VtLade1.Visible = False
+        Invoke(Sub() VtLade1.Visible = False)
     End Sub
 
     Private Sub Button3_Click(sender As System.Object, e As System.EventArgs) Handles Button3.Click
@@ -98,13 +106,13 @@ Public Class OnlineinhalteLektion
             VtLade1.Visible = True
             ' Prefixes the comment with day and month, e.g. "[7.3] Hallo".
             MessageBox.Show(Onlineinhalte.WRequest("kommentarschreiben", LektionName, "[" & CStr(Now.Day) & "." & CStr(Now.Month) & "] " & Me.TextBox1.Text))
-            Me.BackgroundWorker1.RunWorkerAsync()
+            ' While a load is still running, no second one is started.
+            If Not Me.BackgroundWorker1.IsBusy Then Me.BackgroundWorker1.RunWorkerAsync()
         End If
 
     End Sub
 
     Private Sub BackgroundWorker1_DoWork(sender As System.Object, e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
-        Control.CheckForIllegalCrossThreadCalls = False
         Me.Lade()
     End Sub
 

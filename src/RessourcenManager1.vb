@@ -43,9 +43,11 @@ Public Class RessourcenManager1
             Dim Info As New IO.FileInfo(File)
             If Info.Extension.ToLower = ".png" Then
 
-                Using stream As New IO.FileStream(File, IO.FileMode.Open)
-                    ImageList1.Images.Add(New Bitmap(stream))
-                    ImageList2.Images.Add(New Bitmap(stream))
+                ' The picture is read once; each list gets its own copy, which no longer needs
+                ' the stream.
+                Using stream As New IO.FileStream(File, IO.FileMode.Open), Bild As New Bitmap(stream)
+                    ImageList1.Images.Add(New Bitmap(Bild))
+                    ImageList2.Images.Add(New Bitmap(Bild))
                     stream.Dispose()
                 End Using
 
@@ -147,8 +149,10 @@ Public Class RessourcenManager1
 
 
     Private Sub EineEbeneRaufToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles EineEbeneRaufToolStripMenuItem.Click
-        ' This cuts the last path segment and its backslash, so "C:\A\B" becomes "C:\A".
+        ' This cuts the last path segment and its backslash, so "C:\A\B" becomes "C:\A". A drive
+        ' keeps its backslash, so "C:\A" becomes "C:\", and going up from there stays there.
         Pfad = Pfad.Substring(0, Pfad.Length - Pfad.Split("\").Last.Length - 1)
+        If Pfad.EndsWith(":") Then Pfad &= "\"
         Laden()
     End Sub
 
@@ -186,7 +190,7 @@ Public Class RessourcenManager1
                 ' Each item is confirmed separately. Cancel acts like No for that item only, and
                 ' any exception ends the loop with the error message below.
                 If MessageBox.Show("Bist du sicher, dass du" & vbNewLine & Item.Text & vbNewLine & "löschen möchtest?", "Löschen", MessageBoxButtons.YesNoCancel) = Windows.Forms.DialogResult.Yes Then
-                    IO.File.Delete(Pfad & "\" & Item.Text)
+                    If IO.Directory.Exists(Pfad & "\" & Item.Text) Then IO.Directory.Delete(Pfad & "\" & Item.Text, True) Else IO.File.Delete(Pfad & "\" & Item.Text)
                     Laden()
                 End If
             Next
@@ -226,10 +230,12 @@ Public Class RessourcenManager1
                 Next
             End If
         ElseIf e.KeyCode = Keys.Escape Then
-            ' The first Escape leaves the picture view and restores the bars. Escape outside it
-            ' closes the window.
+            ' The first Escape leaves the picture view, releases its pictures and restores the
+            ' bars. Escape outside it closes the window.
             If ImageList.Visible Then
                 ImageList.Visible = False
+                ImageList.Images.ForEach(Sub(Bild) Bild.Dispose())
+                ImageList.Images.Clear()
                 MenuStrip1.Show()
                 StatusStrip1.Show()
             Else
@@ -250,7 +256,14 @@ Public Class RessourcenManager1
 
     Private Sub AusZwischenablageEinfügenToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles AusZwischenablageEinfügenToolStripMenuItem.Click
         For Each Item As String In Clipboard.GetFileDropList
-            IO.File.Copy(Item, Pfad & "\" & Item.Split("\").Last, True)
+            ' A folder is copied with its contents. An entry pasted into its own folder is
+            ' already there.
+            If Item = Pfad & "\" & Item.Split("\").Last Then
+            ElseIf IO.Directory.Exists(Item) Then
+                My.Computer.FileSystem.CopyDirectory(Item, Pfad & "\" & Item.Split("\").Last, True)
+            Else
+                IO.File.Copy(Item, Pfad & "\" & Item.Split("\").Last, True)
+            End If
             Laden()
         Next
     End Sub
@@ -271,6 +284,8 @@ Public Class RessourcenManager1
     Private WithEvents ImageList As New VTImageList With {.Dock = DockStyle.Fill, .Visible = False}
 
     Private Sub BilderToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles BilderToolStripMenuItem.Click
+        ' The pictures of an earlier opening are released before the new ones are loaded.
+        ImageList.Images.ForEach(Sub(Bild) Bild.Dispose())
         ImageList.Images.Clear()
         For Each Item As ListViewItem In ListView1.Items
             ' The extension is compared in lower case, without its dot, against BilderFormate.

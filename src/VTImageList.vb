@@ -75,11 +75,11 @@ Public Class VTImageList
             IsLeftHover = True
             IsHover = True
             Me.Invalidate(New Rectangle(0, 0, 20, Me.Height))
-        ElseIf e.X > Me.Width - 20 AndAlso IsLeftHover = False Then
+        ElseIf e.X > Me.Width - 20 AndAlso IsRightHover = False Then
             IsRightHover = True
             IsHover = True
             Me.Invalidate(New Rectangle(Me.Width - 20, 0, 20, Me.Height))
-        ElseIf ((IsLeftHover = True OrElse IsRightHover = True) AndAlso e.X > 20 AndAlso e.X < Me.Width) OrElse IsHover = False Then
+        ElseIf ((IsLeftHover = True OrElse IsRightHover = True) AndAlso e.X > 20 AndAlso e.X < Me.Width - 20) OrElse IsHover = False Then
             IsHover = True
             Me.Invalidate(New Rectangle(0, 0, 20, Me.Height))
             Me.Invalidate(New Rectangle(Me.Width - 20, 0, 20, Me.Height))

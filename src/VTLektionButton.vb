@@ -45,8 +45,9 @@ Public Class VTLektionButton : Inherits Control
         Dim G As Graphics = e.Graphics
         G.SmoothingMode = SmoothingMode.HighQuality
         ' MouseDown clears IsHover, so a pressed button shows Bild3. After MouseUp the plain image
-        ' stays until the next MouseMove.
-        If IsHover Then
+        ' stays until the next MouseMove. Before Image is assigned nothing is drawn.
+        If Bild Is Nothing Then
+        ElseIf IsHover Then
             G.DrawImage(Bild2, Me.ClientRectangle)
         ElseIf IsClicked Then
             G.DrawImage(Bild3, Me.ClientRectangle)

@@ -45,8 +45,8 @@ Public Class VTLoginButton : Inherits Control
             G.FillRectangle(New SolidBrush(My.Settings.Farbe), Me.ClientRectangle)
         End If
         ' The image box is fixed at 90x90 from (5,5) to match the strips the mouse handlers
-        ' invalidate. It does not follow Size.
-        G.DrawImage(Me.Image, New Rectangle(5, 5, 90, 90))
+        ' invalidate. It does not follow Size. Before Image is assigned only the background shows.
+        If Me.Image IsNot Nothing Then G.DrawImage(Me.Image, New Rectangle(5, 5, 90, 90))
         G = Nothing
     End Sub
     Private IsHover, IsClicked As Boolean

@@ -60,7 +60,14 @@ Public Class VTOButton
         g.DrawString(Lektionssprache, New Font(Font.FontFamily, 10), New SolidBrush(ForeColor), Width - 50 - g.MeasureString(Lektionssprache, New Font(Font.FontFamily, 10)).Width, CInt(Height / 2) - CInt(g.MeasureString(Lektionssprache, New Font(Font.FontFamily, 10)).Height / 2))
         g.DrawString(Lektionsbeschreibung, New Font(Font.FontFamily, 10), New SolidBrush(ForeColor), 5, 25)
         ' Without a picture file for this language, an empty black frame is drawn instead.
-        If IO.File.Exists(Form1.Dir & "\VocTrainor\Bilder\" & Lektionssprache & ".png") Then g.DrawImage(Image.FromFile(Form1.Dir & "\VocTrainor\Bilder\" & Lektionssprache & ".png"), Width - 45, 5, 40, 40) Else g.DrawRectangle(Pens.Black, Width - 45, 5, 40, 40)
+        If IO.File.Exists(Form1.Dir & "\VocTrainor\Bilder\" & Lektionssprache & ".png") Then
+            ' The picture is released after drawing, so the file is not held open.
+            Using Bild As Image = Image.FromFile(Form1.Dir & "\VocTrainor\Bilder\" & Lektionssprache & ".png")
+                g.DrawImage(Bild, Width - 45, 5, 40, 40)
+            End Using
+        Else
+            g.DrawRectangle(Pens.Black, Width - 45, 5, 40, 40)
+        End If
         g = Nothing
     End Sub
 

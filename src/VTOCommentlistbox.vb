@@ -36,11 +36,11 @@ Public Class VTOCommentlistbox
             Dim KommentarSize As SizeF = .MeasureString(Kommentar, New Font("Segoe UI", 10))
             If KommentarSize.Width > itemBounds.Right - 30 - itemBounds.X Then
                 ' Each pass removes 4 characters and adds "...", so the text shrinks by one
-                ' character per pass until it fits 30 px inside the bubble.
+                ' character per pass until it fits 30 px inside the bubble, or only "..." is left.
                 Do
                     Kommentar = Kommentar.Substring(0, Kommentar.Length - 4) & "..."
                     KommentarSize = .MeasureString(Kommentar, New Font("Segoe UI", 10))
-                Loop Until KommentarSize.Width < itemBounds.Right - 30 - itemBounds.X
+                Loop Until KommentarSize.Width < itemBounds.Right - 30 - itemBounds.X OrElse Kommentar.Length <= 3
             End If
             Nutzer = objCommentcontainer.ToString.Split(" ").First
             Nutzer = Nutzer.Trim("[").Trim("]") & "."

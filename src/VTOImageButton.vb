@@ -69,8 +69,10 @@ Public Class VTOImageButton
                 Dim client As New Net.WebClient
                 Try
                     client.DownloadFile(DownloadLink, Form1.Dir & "\VocTrainor\thumbnail " & Name & ".png")
-                    Using stream As New IO.FileStream(Form1.Dir & "\VocTrainor\thumbnail " & Name & ".png", IO.FileMode.Open)
-                        Vorschaubild = New Bitmap(stream)
+                    ' The copy no longer needs the stream, which is closed before the file is
+                    ' deleted.
+                    Using stream As New IO.FileStream(Form1.Dir & "\VocTrainor\thumbnail " & Name & ".png", IO.FileMode.Open), Geladen As New Bitmap(stream)
+                        Vorschaubild = New Bitmap(Geladen)
                     End Using
                     IO.File.Delete(Form1.Dir & "\VocTrainor\thumbnail " & Name & ".png")
                 Catch ex As Exception

@@ -26,12 +26,11 @@ Public Class VTOListBox
             If Me.DesignMode Then
                 .DrawString("Onlineinhalte Listbox", Me.Font, Brushes.Black, 0, 0)
             Else
-                ' The item needs at least three "|". With fewer, Split returns fewer elements and
-                ' the indexing throws.
-                Dim Lektionsname As String = objCommentcontainer.ToString.Split("|")(0)
-                Dim Sprache As String = objCommentcontainer.ToString.Split("|")(1)
-                Dim Beschreibung As String = objCommentcontainer.ToString.Split("|")(2)
-                Dim Autor As String = objCommentcontainer.ToString.Split("|")(3)
+                ' Fields missing from the item, or from the placeholder text, are drawn empty.
+                Dim Lektionsname As String = (objCommentcontainer.ToString & "|||").Split("|")(0)
+                Dim Sprache As String = (objCommentcontainer.ToString & "|||").Split("|")(1)
+                Dim Beschreibung As String = (objCommentcontainer.ToString & "|||").Split("|")(2)
+                Dim Autor As String = (objCommentcontainer.ToString & "|||").Split("|")(3)
                 .SmoothingMode = Drawing2D.SmoothingMode.HighQuality
                 ' Even rows use a gradient from the theme colour to its darker variant. Odd rows
                 ' reverse it and use white text.

@@ -72,8 +72,8 @@ Public Class VTVerticalTabControl
                             format:=SF)
             Next
             ' All tabs sit in one left column, so the right edge of tab 0 marks where the pages
-            ' begin.
-            .DrawLine(Pens.LightGray, GetTabRect(0).Width + GetTabRect(0).X, 0, GetTabRect(0).Width + GetTabRect(0).X, Height)
+            ' begin. Without tabs there is no such edge.
+            If TabCount > 0 Then .DrawLine(Pens.LightGray, GetTabRect(0).Width + GetTabRect(0).X, 0, GetTabRect(0).Width + GetTabRect(0).X, Height)
         End With
     End Sub
 

@@ -26,12 +26,16 @@ Public Class Vokabelliste
         Pfad = Form1.Dir & "\VocTrainor\Lektionen\" & Me.Lektion.Name & ".ini"
         BackgroundWorker1.RunWorkerAsync()
     End Sub
+    ''' <summary>
+    ''' Runs on the worker thread: the file is read there, and each line is added to the list on
+    ''' the form's thread through Invoke.
+    ''' </summary>
     Public Sub Laden() ' Lädt die Werte ins Formular
         If My.Computer.FileSystem.FileExists(Pfad) Then
             Using Datei As New System.IO.StreamReader(Pfad)
                 While (Datei.EndOfStream = False)
-
-                    ListBox1.Items.Add(Datei.ReadLine()) 'Fügt die Daten der ListBox hinzu
+                    Dim Zeile As String = Datei.ReadLine()
+                    Invoke(Sub() ListBox1.Items.Add(Zeile)) 'Fügt die Daten der ListBox hinzu
                 End While
             End Using
         End If
@@ -63,6 +67,17 @@ Public Class Vokabelliste
 
     Private Sub BackgroundWorker1_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
         Laden()
+    End Sub
+
+    ''' <summary>
+    ''' A lesson that could not be read is closed again, so Speichern cannot write the incomplete
+    ''' list over its file.
+    ''' </summary>
+    Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
+        If e.Error IsNot Nothing Then
+            MessageBox.Show("Die Lektion konnte nicht geladen werden: " & e.Error.Message, "VocTrainor", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Me.Close()
+        End If
     End Sub
 
     Private Sub VtLinkLabel1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VtLinkLabel1.Click

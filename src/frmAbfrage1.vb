@@ -86,6 +86,8 @@ Public Class frmAbfrage1
     End Sub
 
     Private Sub VtZurück1_Click(sender As Object, e As EventArgs) Handles VtZurück1.Click
+        ' During the slide-out the lesson is already closed and logged.
+        If Timer2.Enabled Then Exit Sub
         Form1.VtAuswertungslistbox1.Items.Add(Now & "|" & Lektion.Name & "|" & Korrekte & "|" & Falsche & "|" & Environment.UserName & "|" & "Abgebrochen")
         Form1.AuswertungenSpeichern()
         Schließen()
@@ -121,15 +123,16 @@ Public Class frmAbfrage1
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         ' A VB String compares equal to Nothing when empty, so an empty box skips checking but
         ' still refreshes the chart and clears the box. Enter reaches here even though the button
-        ' is disabled.
+        ' is disabled. During the slide-out the lesson is already closed and logged.
+        If Timer2.Enabled Then Exit Sub
         If TextBox1.Text <> Nothing Then
             If TextBox1.Text = Richtiges Then
 
-                ' Remove deletes only the first line equal to "question|answer", so a word listed
+                ' Remove deletes only the first line with this question and answer, so a word listed
                 ' twice must be answered correctly twice. Wrong answers stay in the list and can
                 ' come up again. This has to run before Zufall, which overwrites Label1 and
                 ' Richtiges.
-                Liste.Remove(Label1.Text & "|" & Richtiges)
+                Liste.Remove(Liste.FirstOrDefault(Function(Zeile) Zeile.Split("|")(0) = Label1.Text AndAlso Zeile.Split("|")(1) = Richtiges))
 
                 Label7.Text = "Korrekt"
                 Label7.ForeColor = Color.Green
@@ -246,7 +249,7 @@ Public Class frmAbfrage1
         Label4.Top -= 1
         BackGround.Image = Filter(BackGroundBild, 0 - Panel1.Height + 80, 0 - Panel1.Height + 80, 0 - Panel1.Height + 80, 0)
 
-        If Panel1.Height < 80 Then
+        If Panel1.Height <= 80 Then
             Timer4.Stop()
             BackGround.Hide()
         End If
