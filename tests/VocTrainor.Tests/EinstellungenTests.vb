@@ -61,6 +61,28 @@ Public Class EinstellungenTests
     End Sub
 
     <Fact>
+    Sub EventManager_VorschlägeAmZeilenanfangUndNachDerKlammer()
+        NeuesForm1()
+        Dim M As New EventManager
+        Meldungen(Sub() M.Show())
+        Using M
+            ' Caret at the end of a second line without a colon.
+            M.RichTextBox1.Text = "[STARTUP]" & vbLf & "abc"
+            M.RichTextBox1.SelectionStart = M.RichTextBox1.TextLength
+            Auslösen(M.RichTextBox1, "OnSelectionChanged", EventArgs.Empty)
+            Assert.DoesNotContain("VARIABLE|*", M.ListBox1.Items.Cast(Of String))
+            ' A picked event goes in at the caret, and the caret follows it.
+            M.RichTextBox1.Text = "MSG:Hi"
+            M.RichTextBox1.SelectionStart = 0
+            Auslösen(M.RichTextBox1, "OnSelectionChanged", EventArgs.Empty)
+            M.ListBox1.SelectedItem = "►|[STARTUP]"
+            Taste(M.RichTextBox1, Keys.Tab)
+            Assert.Equal("[STARTUP]MSG:Hi", M.RichTextBox1.Text)
+            Assert.Equal(9, M.RichTextBox1.SelectionStart)
+        End Using
+    End Sub
+
+    <Fact>
     Sub Fremdzeichen_SätzeWerdenGelistetGespeichertUndEingefügt()
         Dim F = NeuesForm1()
         File.WriteAllText(Datei(F, "Fremdzeichen\Spanisch.ini"), "áé")
@@ -74,6 +96,12 @@ Public Class EinstellungenTests
         End Using
         Assert.Equal("áéñ", File.ReadAllText(Datei(F, "Fremdzeichen\Spanisch.ini")))
 
+        ' An empty set gets an empty page.
+        File.WriteAllText(Datei(F, "Fremdzeichen\Leer.ini"), "")
+        Using Z As New Fremdzeichen
+            Assert.Empty(Meldungen(Sub() Z.Show()))
+            Assert.Contains("Leer", Z.VtVerticalTabControl1.TabPages.Cast(Of TabPage).Select(Function(P) P.Text))
+        End Using
         Dim L = Lektion(F, "Wort", "Spanisch", "Jahr|año")
         Using Q As New frmAbfrage1 With {.Lektion = L}
             Q.Show()

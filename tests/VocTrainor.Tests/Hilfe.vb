@@ -54,15 +54,19 @@ Module Hilfe
     End Sub
 
     ''' <summary>
-    ''' Runs Aktion; every message box it opens is recorded and answered with Antwort. Returns
-    ''' the texts of the boxes.
+    ''' Runs Aktion; every message box it opens is recorded and answered with Antwort, and the
+    ''' program's error dialog (Fehler) with "Fortfahren". Returns the texts of the boxes.
     ''' </summary>
     Function Meldungen(Aktion As Action, Optional Antwort As DialogResult = DialogResult.OK) As List(Of String)
         Dim Texte As New List(Of String)
         Dim Erledigt As New HashSet(Of Form)
         MitUhr(Aktion, Sub(Uhr)
-                           For Each Box In Application.OpenForms.Cast(Of Form).Where(Function(X) X.GetType.Name = "MessageBoxForm").ToList
-                               If Erledigt.Add(Box) Then
+                           For Each Box In Application.OpenForms.Cast(Of Form).Where(Function(X) X.GetType.Name = "MessageBoxForm" OrElse TypeOf X Is Fehler).ToList
+                               If Not Erledigt.Add(Box) Then
+                               ElseIf TypeOf Box Is Fehler Then
+                                   Texte.Add(DirectCast(Box, Fehler).g)
+                                   Box.DialogResult = DialogResult.OK
+                               Else
                                    Texte.Add(CStr(Box.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Box)))
                                    Box.DialogResult = Antwort
                                End If
@@ -86,9 +90,9 @@ Module Hilfe
         Auslösen(Ziel, "OnClick", EventArgs.Empty)
     End Sub
 
-    ''' <summary>Raises a protected input event (OnClick, OnKeyDown ...) on a control, as user input does.</summary>
+    ''' <summary>Raises a protected event (OnClick, OnKeyDown, OnPaint ...) on a control, as user input or Windows does.</summary>
     Sub Auslösen(Ziel As Control, Ereignis As String, Argumente As EventArgs)
-        GetType(Control).GetMethod(Ereignis, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Ziel, {Argumente})
+        Ziel.GetType.GetMethod(Ereignis, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Ziel, {Argumente})
     End Sub
 
     Sub Taste(Ziel As Control, Key As Keys)

@@ -99,6 +99,20 @@ Public Class LektionenTests
         Liste.ListBox1.SelectedIndex = 1
         Taste(Liste.ListBox1, Keys.Delete)
         Assert.Equal({"red|rot", "green|grün", "black|schwarz"}, File.ReadAllLines(Pfad))
+
+        ' A lesson file that cannot be read is not shown, so nothing is saved over it.
+        Using Sperre As New FileStream(Pfad, FileMode.Open, FileAccess.ReadWrite, FileShare.None)
+            Dim Texte = Meldungen(Sub()
+                                      F.ChangeLektion(F.Lektionen(0))
+                                      Liste = F.TabPage4.Controls.OfType(Of Vokabelliste).First
+                                      Do
+                                          Application.DoEvents()
+                                      Loop While Liste.BackgroundWorker1.IsBusy
+                                      Warten(100)
+                                  End Sub)
+            Assert.StartsWith("Die Lektion konnte nicht geladen werden", Texte.Single)
+        End Using
+        Assert.True(Liste.IsDisposed)
     End Sub
 
     <Fact>
@@ -131,6 +145,27 @@ Public Class LektionenTests
         End Using
         Assert.Contains("Reise", F.ListBox1.Items.Cast(Of String))
         Assert.Equal({"Zug|train", "Bahnhof|station"}, File.ReadAllLines(Datei(F, "Lektionen\Reise.ini")))
+
+        ' The same lesson again is only copied over the old one when the user agrees.
+        File.WriteAllLines(Path.Combine(Quelle, "Reise.txt"), {"Bus|bus"})
+        Using Import As New Importmanager
+            Import.Show()
+            Import.Suche(New DirectoryInfo(Quelle), ".txt")
+            Import.CheckedListBox1.SetItemChecked(0, True)
+            Auslösen(Import.CheckedListBox1, "OnMouseMove", New MouseEventArgs(MouseButtons.None, 0, 5, 5, 0))
+            Assert.Equal({"""Reise"" existiert bereits. Willst du diese Lektion ersetzen?"}, Meldungen(Sub() Import.Button2.PerformClick(), DialogResult.No))
+            ' A second search while one runs leaves the first one going; this one runs for at least
+            ' half a second.
+            AddHandler Import.BackgroundWorker1.DoWork, Sub() Threading.Thread.Sleep(500)
+            Meldungen(Sub()
+                          Klick(Import.VtLinkLabel14)
+                          Klick(Import.VtLinkLabel14)
+                      End Sub, DialogResult.No)
+            Import.Button1.PerformClick()
+            Warten(200)
+        End Using
+        Assert.Equal({"Zug|train", "Bahnhof|station"}, File.ReadAllLines(Datei(F, "Lektionen\Reise.ini")))
+        Assert.Single(F.Lektionen, Function(L) L.Name = "Reise")
     End Sub
 
     Private Shared Function Seiten(Dokument As PrintDocument) As Integer
@@ -145,7 +180,13 @@ Public Class LektionenTests
         Dim F = NeuesForm1()
         Dim Zeilen = Enumerable.Range(1, 30).Select(Function(I) "w" & I & "|W" & I).ToArray
         Lektion(F, "Viele", "Englisch", Zeilen)
+        ' Without a selected lesson the list's menu offers no printing.
+        F.ContextMenuStrip1.Show(F.ListBox1, Point.Empty)
+        Assert.False(F.DruckenToolStripMenuItem.Enabled)
+        F.ContextMenuStrip1.Close()
         F.ListBox1.SelectedItem = "Viele"
+        F.ContextMenuStrip1.Show(F.ListBox1, Point.Empty)
+        F.ContextMenuStrip1.Close()
         Dim PdfOrdner = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
         Dim PdfVorher = If(Directory.Exists(PdfOrdner), Directory.GetFiles(PdfOrdner).Length, 0)
         ImDialog(Of Druckdialog)(Sub() F.DruckenToolStripMenuItem.PerformClick(),

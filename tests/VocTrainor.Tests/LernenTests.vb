@@ -144,6 +144,17 @@ Public Class LernenTests
     End Sub
 
     <Fact>
+    Sub Diagramme_UndListenZeichnenOhneDaten()
+        Using Bild As New Bitmap(300, 200), G = Graphics.FromImage(Bild),
+              D As New Diagramm2 With {.Size = Bild.Size}, Reiter As New VTVerticalTabControl, Liste As New VTOListBox
+            Auslösen(D, "OnPaint", New PaintEventArgs(G, D.ClientRectangle))
+            Auslösen(Reiter, "OnPaint", New PaintEventArgs(G, Reiter.ClientRectangle))
+            ' An empty list draws its placeholder with index -1.
+            Auslösen(Liste, "OnDrawItem", New DrawItemEventArgs(G, Liste.Font, New Rectangle(0, 0, 300, 60), -1, DrawItemState.None))
+        End Using
+    End Sub
+
+    <Fact>
     Sub CreatePieChar_RingAusRichtigenUndFalschen()
         Dim Bild As Bitmap = Module1.CreatePieChar(3, 1, New Size(1002, 1002), Color.White)
         ' Richtige run clockwise from 0° (right) to 268°, Falsche from 270° to 358°; the 2° gaps

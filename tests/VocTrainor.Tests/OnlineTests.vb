@@ -69,6 +69,26 @@ Public Class OnlineTests
     End Sub
 
     <Fact>
+    Sub Onlineinhalte_OhneVerbindungLeereListe()
+        NeuesForm1()
+        Dim Proxy = Net.WebRequest.DefaultWebProxy
+        Einstellung.Internetzugriff = True
+        Try
+            ' Nothing listens on port 9, so every request fails.
+            Net.WebRequest.DefaultWebProxy = New Net.WebProxy("http://127.0.0.1:9")
+            Using Fenster As New Onlineinhalte
+                Fenster.Show()
+                Fertig(Fenster.BackgroundWorker1)
+                Assert.Empty(Fenster.VtoListBox1.Items)
+                Assert.False(Fenster.VtLade1.Visible)
+            End Using
+        Finally
+            Net.WebRequest.DefaultWebProxy = Proxy
+            Einstellung.Reset()
+        End Try
+    End Sub
+
+    <Fact>
     Sub Neuigkeiten_NurMitInternetzugriff()
         Dim F = NeuesForm1()
         Try
