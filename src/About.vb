@@ -18,6 +18,7 @@ Public Class About
         ' height 19 gives client point (39, 209).
         k.Point = Me.PointToScreen(New Point(VtLinkLabel2.Left, VtLinkLabel2.Top + VtLinkLabel2.Height))
         k.ShowDialog()
+        k.Dispose()
     End Sub
 
     Private Sub VtLinkLabel3_Click(sender As Object, e As System.EventArgs) Handles VtLinkLabel3.Click
@@ -29,6 +30,7 @@ Public Class About
         k.Link = "VB-Paradise|https://community.example/index.php/User/1002"
         k.Point = Me.PointToScreen(New Point(VtLinkLabel3.Left, VtLinkLabel3.Top + VtLinkLabel3.Height))
         k.ShowDialog()
+        k.Dispose()
     End Sub
 
     Private Sub VtLinkLabel4_Click(sender As Object, e As System.EventArgs) Handles VtLinkLabel4.Click
@@ -38,6 +40,7 @@ Public Class About
         "Bitte teile dein Feedback :D"
         k.Point = Me.PointToScreen(New Point(VtLinkLabel4.Left, VtLinkLabel4.Top + VtLinkLabel4.Height))
         k.ShowDialog()
+        k.Dispose()
     End Sub
 
     Private Sub VtLinkLabel1_Click(sender As Object, e As System.EventArgs) Handles VtLinkLabel1.Click
@@ -49,6 +52,7 @@ Public Class About
         k.Link2 = "VB-Paradise|https://community.example/index.php/User/1001"
         k.Point = Me.PointToScreen(New Point(VtLinkLabel1.Left, VtLinkLabel1.Top + VtLinkLabel1.Height))
         k.ShowDialog()
+        k.Dispose()
     End Sub
 
     Private Sub VtLinkLabel6_Click(sender As Object, e As System.EventArgs) Handles VtLinkLabel6.Click
@@ -59,5 +63,6 @@ Public Class About
         Dim c As New AboutChangelog()
         ' Modal; returns only after the changelog window closes.
         c.ShowDialog()
+        c.Dispose()
     End Sub
 End Class

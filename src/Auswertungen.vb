@@ -127,7 +127,9 @@ Public Class Auswertungen
             If .ShowDialog() = DialogResult.OK Then
                 bmp.Save(.FileName)
             End If
+            .Dispose()
         End With
+        bmp.Dispose()
     End Sub
 
     Private Sub Chart2_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Chart2.DoubleClick
@@ -164,6 +166,7 @@ Public Class Auswertungen
                 VtSwitcher1.Checked = False
                 .VtVerticalTabControl1.SelectedIndex = VtVerticalTabControl1.SelectedIndex
                 .ShowDialog()
+                .Dispose()
             End With
         Else
             Me.Close()

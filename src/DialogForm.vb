@@ -91,6 +91,7 @@ Public Class DialogForm
         r.CloseFigure()
 
         e.Graphics.DrawPath(Pens.Black, r)
+        r.Dispose()
     End Sub
 
     Private Sub DialogForm_SizeChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.SizeChanged

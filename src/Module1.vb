@@ -85,6 +85,8 @@ Module Module1
         Dim g As Graphics = Graphics.FromImage(filterbitmap)
 
         g.DrawImage(filterbitmap, rc, 0, 0, filterbitmap.Width, filterbitmap.Height, GraphicsUnit.Pixel, listImageAttributes)
+        g.Dispose()
+        listImageAttributes.Dispose()
 
 
         Return filterbitmap

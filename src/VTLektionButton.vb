@@ -93,7 +93,10 @@ Public Class VTLektionButton : Inherits Control
         ImageAttributes.SetColorMatrix(ColorMatrix)
         'dem Graphics-Objekt die color matrix zusammen mit den neuen koordinaten übergeben, damit es selbst übernehmen kann
         Dim original As New Rectangle(0, 0, bm.Width, bm.Height)
-        Graphics.FromImage(bm).DrawImage(bm, original, 0, 0, bm.Width, bm.Height, GraphicsUnit.Pixel, ImageAttributes)
+        Using Grafik As Graphics = Graphics.FromImage(bm)
+            Grafik.DrawImage(bm, original, 0, 0, bm.Width, bm.Height, GraphicsUnit.Pixel, ImageAttributes)
+        End Using
+        ImageAttributes.Dispose()
 
         Return bm
     End Function

@@ -80,6 +80,7 @@ Public Class VTOImageButton
                     ' fallback icon, and no further download is attempted.
                     Vorschaubild = My.Resources.Icon1
                 End Try
+                client.Dispose()
             End If
 
             If Vorschaubild IsNot Nothing AndAlso Not DesignMode Then

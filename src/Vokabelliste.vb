@@ -61,7 +61,7 @@ Public Class Vokabelliste
             .ShowDialog()
             ' Saves after the dialog closes, whether or not a word was added.
             Speichern()
-
+            .Dispose()
         End With
     End Sub
 
@@ -84,6 +84,7 @@ Public Class Vokabelliste
         With New LernenWählen
             .Lektion = Me.Lektion
             .ShowDialog()
+            .Dispose()
         End With
     End Sub
 

@@ -57,6 +57,12 @@ Public Class LektionenTests
             F.ListBox1.SelectedItem = Name
             Taste(F.ListBox1, Keys.Enter)
         Next
+        ' The lists load on their workers; the next test's Form1 must not replace this one before.
+        For Each Liste In F.TabPage4.Controls.OfType(Of Vokabelliste)
+            Do While Liste.BackgroundWorker1.IsBusy
+                Application.DoEvents()
+            Loop
+        Next
         Assert.Equal(2, F.TabControl1.SelectedIndex)
         Assert.Equal("B", F.AktuelleLektion.Name)
         Assert.Equal({"B", "C", "A"}, File.ReadAllLines(Datei(F, "Verlauf.ini")))
