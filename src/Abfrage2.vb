@@ -1,4 +1,4 @@
-﻿Public Class Abfrage2
+Public Class Abfrage2
     Public Property Lektion As Lektion
     Dim Korrekte As Integer = 0
     Dim Falsche As Integer = 0
