@@ -258,11 +258,12 @@ Public Class RessourcenManager1
         For Each Item As String In Clipboard.GetFileDropList
             ' A folder is copied with its contents. An entry pasted into its own folder is
             ' already there.
-            If Item = Pfad & "\" & Item.Split("\").Last Then
+            Dim Ziel As String = Pfad & "\" & Item.Split("\").Last
+            If Item = Ziel Then
             ElseIf IO.Directory.Exists(Item) Then
-                My.Computer.FileSystem.CopyDirectory(Item, Pfad & "\" & Item.Split("\").Last, True)
+                My.Computer.FileSystem.CopyDirectory(Item, Ziel, True)
             Else
-                IO.File.Copy(Item, Pfad & "\" & Item.Split("\").Last, True)
+                IO.File.Copy(Item, Ziel, True)
             End If
             Laden()
         Next

@@ -99,6 +99,14 @@ Module Hilfe
         Auslösen(Ziel, "OnKeyDown", New KeyEventArgs(Key))
     End Sub
 
+    ''' <summary>Lets Worker start, then pumps messages until it has finished.</summary>
+    Sub Fertig(Worker As ComponentModel.BackgroundWorker)
+        Warten(100)
+        Do While Worker.IsBusy
+            Application.DoEvents()
+        Loop
+    End Sub
+
     ''' <summary>Pumps messages for about Millisekunden, so timers and workers can run.</summary>
     Sub Warten(Millisekunden As Integer)
         Dim Ende = Now.AddMilliseconds(Millisekunden)

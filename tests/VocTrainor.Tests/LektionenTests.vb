@@ -59,9 +59,7 @@ Public Class LektionenTests
         Next
         ' The lists load on their workers; the next test's Form1 must not replace this one before.
         For Each Liste In F.TabPage4.Controls.OfType(Of Vokabelliste)
-            Do While Liste.BackgroundWorker1.IsBusy
-                Application.DoEvents()
-            Loop
+            Fertig(Liste.BackgroundWorker1)
         Next
         Assert.Equal(2, F.TabControl1.SelectedIndex)
         Assert.Equal("B", F.AktuelleLektion.Name)
@@ -111,9 +109,7 @@ Public Class LektionenTests
             Dim Texte = Meldungen(Sub()
                                       F.ChangeLektion(F.Lektionen(0))
                                       Liste = F.TabPage4.Controls.OfType(Of Vokabelliste).First
-                                      Do
-                                          Application.DoEvents()
-                                      Loop While Liste.BackgroundWorker1.IsBusy
+                                      Fertig(Liste.BackgroundWorker1)
                                       Warten(100)
                                   End Sub)
             Assert.StartsWith("Die Lektion konnte nicht geladen werden", Texte.Single)

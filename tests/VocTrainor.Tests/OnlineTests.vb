@@ -7,13 +7,6 @@ Imports VocTrainor
 Public Class OnlineTests
     Private ReadOnly Einstellung As Global.VocTrainor.My.MySettings = Global.VocTrainor.My.MySettings.Default
 
-    Private Shared Sub Fertig(Worker As ComponentModel.BackgroundWorker)
-        Warten(100)
-        Do While Worker.IsBusy
-            Application.DoEvents()
-        Loop
-    End Sub
-
     <Fact>
     Sub Onlineinhalte_HochladenListeSuchenKommentierenHerunterladen()
         Dim F = NeuesForm1()
