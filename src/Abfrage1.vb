@@ -48,11 +48,11 @@ Public Class Abfrage1
     ''' <summary>
     ''' Resets the main window title that Load set to the lesson name.
     ''' </summary>
-    Private Sub frmAbfrage1_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub Abfrage1_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         Form1.Text = "VocTrainor"
     End Sub
 
-    Private Sub frmAbfrage1_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub Abfrage1_Load(sender As Object, e As EventArgs) Handles Me.Load
         Label3.Text = Me.Lektion.Name
         Label3.ForeColor = ColorTranslator.FromHtml(Settings.Load("Farbe"))
         Form1.Text = Me.Lektion.Name & " - VocTrainor"
@@ -74,7 +74,7 @@ Public Class Abfrage1
     ''' <summary>
     ''' The form has no border style, so the bottom and right edges are drawn here.
     ''' </summary>
-    Private Sub frmAbfrage1_Paint(sender As Object, e As PaintEventArgs) Handles Me.Paint
+    Private Sub Abfrage1_Paint(sender As Object, e As PaintEventArgs) Handles Me.Paint
         With e.Graphics
             .SmoothingMode = SmoothingMode.HighQuality
             .DrawLine(Pens.Black, 0, Height - 1, Width, Height - 1)

@@ -1,6 +1,6 @@
 Public Class About
 
-    Private Sub About2_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub About_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
         Me.Label1.Text = "Version: " & [String].Format(My.Application.Info.Version.ToString())
         Me.Label2.Text = My.Application.Info.Copyright
         Me.VtLinkLabel1.Text = My.Application.Info.CompanyName

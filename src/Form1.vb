@@ -300,7 +300,7 @@ Public Class Form1
         ChangeLektionByString(ZuletztVerwendet3)
     End Sub
 
-    Private Sub VtLinkLabel4_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VtLinkLabel4.Click
+    Private Sub VtLinkLabel4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VtLinkLabel4.Click
         Dim Form As New Importmanager
         Form.ShowDialog()
     End Sub
@@ -420,7 +420,7 @@ Public Class Form1
     End Sub
 
     Private Sub LektionImportierenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LektionImportierenToolStripMenuItem.Click
-        VtLinkLabel4_Click_1(sender, e)
+        VtLinkLabel4_Click(sender, e)
     End Sub
 
     Private Sub ContextMenuStrip1_Opening(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles ContextMenuStrip1.Opening
@@ -503,7 +503,7 @@ Public Class Form1
         End If
     End Sub
 
-    Private Sub VTStatusBarLabel4Label5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VTStatusBarLabel5.Click
+    Private Sub VTStatusBarLabel5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VTStatusBarLabel5.Click
         Dim Form As New About
         Form.ShowDialog()
     End Sub

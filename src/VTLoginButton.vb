@@ -51,10 +51,7 @@ Public Class VTLoginButton : Inherits Control
     End Sub
     Private IsHover, IsClicked As Boolean
 
-    ''' <summary>
-    ''' Handles Me binds these handlers to this control despite their VTLektionButton names.
-    ''' </summary>
-    Private Sub VTLektionButton_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
+    Private Sub VTLoginButton_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseDown
         IsClicked = True
         IsHover = False
         ' The four strips cover the 100x150 control except the 90x90 image block at (5,5): 475 +
@@ -66,7 +63,7 @@ Public Class VTLoginButton : Inherits Control
         Me.Invalidate(New Rectangle(0, 95, 100, 55))
     End Sub
 
-    Private Sub VTLektionButton_MouseLeave(sender As Object, e As System.EventArgs) Handles Me.MouseLeave
+    Private Sub VTLoginButton_MouseLeave(sender As Object, e As System.EventArgs) Handles Me.MouseLeave
         IsHover = False
         Me.Invalidate(New Rectangle(0, 0, 5, 95))
         Me.Invalidate(New Rectangle(95, 0, 5, 95))
@@ -74,7 +71,7 @@ Public Class VTLoginButton : Inherits Control
         Me.Invalidate(New Rectangle(0, 95, 100, 55))
     End Sub
 
-    Private Sub VTLektionButton_MouseMove(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
+    Private Sub VTLoginButton_MouseMove(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseMove
         If Not IsHover And Not IsClicked Then
             IsHover = True
             Me.Invalidate(New Rectangle(0, 0, 5, 95))
@@ -84,7 +81,7 @@ Public Class VTLoginButton : Inherits Control
         End If
     End Sub
 
-    Private Sub VTLektionButton_MouseUp(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp
+    Private Sub VTLoginButton_MouseUp(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles Me.MouseUp
         IsClicked = False
         Me.Invalidate(New Rectangle(0, 0, 5, 95))
         Me.Invalidate(New Rectangle(95, 0, 5, 95))

@@ -80,14 +80,14 @@ Public Class VTVerticalTabControl
     ''' <summary>
     ''' With Schnell set, hover is never tracked and mouse moves cause no repaint.
     ''' </summary>
-    Private Sub VTTabControl_MouseLeave(sender As Object, e As EventArgs) Handles Me.MouseLeave
+    Private Sub VTVerticalTabControl_MouseLeave(sender As Object, e As EventArgs) Handles Me.MouseLeave
         If Not My.Settings.Schnell Then
             IsHover = False
             Invalidate()
         End If
     End Sub
 
-    Private Sub VTTabControl_MouseMove(sender As Object, e As MouseEventArgs) Handles Me.MouseMove
+    Private Sub VTVerticalTabControl_MouseMove(sender As Object, e As MouseEventArgs) Handles Me.MouseMove
         If Not My.Settings.Schnell Then
             If Not DesignMode Then
                 IsHover = True
