@@ -37,7 +37,7 @@ Public Class Diagramm
         Dim g As Graphics = e.Graphics
         g.SmoothingMode = Drawing2D.SmoothingMode.HighQuality
         ' BackColor equals TransparencyKey, so any pixels drawn in it show through.
-        g.DrawImage(Module1.CreatePieChar(Wert1, Wert2, New Size(Me.Width - 10, Me.Height - 10), Me.BackColor), 5, 5)
+        g.DrawImage(Module1.CreatePieChart(Wert1, Wert2, New Size(Me.Width - 10, Me.Height - 10), Me.BackColor), 5, 5)
 
     End Sub
 

@@ -98,7 +98,7 @@ Public Class Druckdialog
                     ' still advances.
                     g.DrawString(Liste(ListeIndex).Split("|")(5) & " am " & Liste(ListeIndex).Split("|")(0) & " von " & Liste(ListeIndex).Split("|")(4), New Font(Me.Font.FontFamily, 9), New SolidBrush(Color.Black), New Point(20, 60 + zeilenabstand + 25))
                     ' The chart is rendered at 150×150 pixels, then scaled into a 20×20 mm box.
-                    g.DrawImage(CreatePieChar(CInt(Liste(ListeIndex).Split("|")(2)), CInt(Liste(ListeIndex).Split("|")(3)), New Size(150, 150), Color.White), 130, 60 + zeilenabstand + 5, 20, 20)
+                    g.DrawImage(CreatePieChart(CInt(Liste(ListeIndex).Split("|")(2)), CInt(Liste(ListeIndex).Split("|")(3)), New Size(150, 150), Color.White), 130, 60 + zeilenabstand + 5, 20, 20)
                     g.FillRectangle(Brushes.Green, New Rectangle(100, 60 + zeilenabstand + 10, 4, 4))
                     g.DrawString("Korrekte: " & Liste(ListeIndex).Split("|")(2), New Font(Me.Font.FontFamily, 9), New SolidBrush(Color.Black), New Point(105, 60 + zeilenabstand + 10))
                     g.FillRectangle(Brushes.Red, New Rectangle(100, 60 + zeilenabstand + 15, 4, 4))

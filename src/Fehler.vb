@@ -1,12 +1,12 @@
 Public Class Fehler
-    Public Property g As String
+    Public Property Fehlermeldung As String
     Public Property Fehlerbericht As String
     Public Property Beenden As Boolean = False
     ''' <summary>
-    ''' Set g and Fehlerbericht before showing; they are read only on load.
+    ''' Set Fehlermeldung and Fehlerbericht before showing; they are read only on load.
     ''' </summary>
     Private Sub Fehler_Load(sender As Object, e As EventArgs) Handles Me.Load
-        TextBox1.Text = g
+        TextBox1.Text = Fehlermeldung
         TextBox2.Text = DateAndTime.Now.ToString & " " + System.Environment.UserName & _
             vbNewLine & "VocTrainor " & String.Format(My.Application.Info.Version.ToString) & vbNewLine & vbNewLine & Fehlerbericht
     End Sub

@@ -282,12 +282,12 @@ Public Class Form1
         ElseIf TabControl1.SelectedIndex = 3 Then
             ' The settings form is created on the first visit only and reused afterwards.
             If TabPage5.Controls.Count = 0 Then
-                Dim Liste As New Einstellungen
-                Liste.FormBorderStyle = Windows.Forms.FormBorderStyle.None
-                Liste.Dock = DockStyle.Fill
-                Liste.TopLevel = False
-                TabPage5.Controls.Add(Liste)
-                Liste.Show()
+                Dim Einstellungen As New Einstellungen
+                Einstellungen.FormBorderStyle = Windows.Forms.FormBorderStyle.None
+                Einstellungen.Dock = DockStyle.Fill
+                Einstellungen.TopLevel = False
+                TabPage5.Controls.Add(Einstellungen)
+                Einstellungen.Show()
             End If
         ElseIf TabControl1.SelectedIndex = 4 Then
             ' Reloaded on each visit, which also picks up a deleted Auswertungen.ini.

@@ -3,7 +3,7 @@
 ''' typed language to Sprachen.ini.
 ''' </summary>
 Public Class LektionNeu
-    Public Property Name1 As String = ""
+    Public Property Lektionsname As String = ""
 
     Public Sub New(Optional ByVal Name As String = "")
 
@@ -11,7 +11,7 @@ Public Class LektionNeu
         InitializeComponent()
         ' A non-empty name is put into the name box and locks it in Load, so the caller fixes the
         ' lesson name.
-        Name1 = Name
+        Lektionsname = Name
         ' Fügen Sie Initialisierungen nach dem InitializeComponent()-Aufruf hinzu.
 
     End Sub
@@ -85,8 +85,8 @@ Public Class LektionNeu
                 End While
             End Using
         End If
-        If Name1 <> "" Then
-            TextBox1.Text = Name1
+        If Lektionsname <> "" Then
+            TextBox1.Text = Lektionsname
             TextBox1.Enabled = False
         End If
     End Sub

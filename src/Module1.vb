@@ -9,7 +9,7 @@ Module Module1
     ''' leave a gap. With 3 right and 1 wrong: green 0° to 268°, red 270° to 358°. With both zero,
     ''' only the centre disk is drawn.
     ''' </summary>
-    Function CreatePieChar(ByVal Richtige As Integer, ByVal Falsche As Integer, ByVal Größe As Size, ByVal Hintergrund As Color) As Image
+    Function CreatePieChart(ByVal Richtige As Integer, ByVal Falsche As Integer, ByVal Größe As Size, ByVal Hintergrund As Color) As Image
         Dim richtt As Integer = 0
         Dim gesamt As Integer = 0
         Dim falscht As Integer = 0
@@ -126,26 +126,26 @@ Module Module1
                     Next
                 End If
                 If line.StartsWith(Text) Then
-                    Dim hmm As String = line.Substring(Text.Length)
+                    Dim Aktion As String = line.Substring(Text.Length)
                     ' Links and drive paths are opened only after the user confirms.
-                    If hmm.StartsWith("mailto:") = True Or hmm.StartsWith("https://") = True Or hmm.StartsWith("http://") = True Then
-                        If MessageBox.Show("Willst du zulassen, dass " & Chr(34) & hmm & Chr(34) & " geöffnet wird?", "VocTrainor", MessageBoxButtons.YesNo) = Windows.Forms.DialogResult.Yes Then Process.Start(hmm)
-                    ElseIf hmm.StartsWith("MSG:") Then
-                        MessageBox.Show(hmm.Substring(4), "VocTrainor")
-                    ElseIf hmm.StartsWith("SelectedTab:") Then
+                    If Aktion.StartsWith("mailto:") = True Or Aktion.StartsWith("https://") = True Or Aktion.StartsWith("http://") = True Then
+                        If MessageBox.Show("Willst du zulassen, dass " & Chr(34) & Aktion & Chr(34) & " geöffnet wird?", "VocTrainor", MessageBoxButtons.YesNo) = Windows.Forms.DialogResult.Yes Then Process.Start(Aktion)
+                    ElseIf Aktion.StartsWith("MSG:") Then
+                        MessageBox.Show(Aktion.Substring(4), "VocTrainor")
+                    ElseIf Aktion.StartsWith("SelectedTab:") Then
                         ' The rest of the line is converted to the tab index, so text that is not
                         ' a number throws.
-                        Form1.TabControl1.SelectedIndex = hmm.Substring(12)
-                    ElseIf hmm = "CloseVocTrainor" Then
+                        Form1.TabControl1.SelectedIndex = Aktion.Substring(12)
+                    ElseIf Aktion = "CloseVocTrainor" Then
                         End
-                    ElseIf hmm.StartsWith("set:") Then
+                    ElseIf Aktion.StartsWith("set:") Then
                         ' "set:Lang:de" stores "Lang|de", and later lines then replace "*Lang"
                         ' with "de". Only the text up to a third colon is kept.
-                        AddedSettings.Add(hmm.Split(":")(1) & "|" & hmm.Split(":")(2))
+                        AddedSettings.Add(Aktion.Split(":")(1) & "|" & Aktion.Split(":")(2))
                     End If
                     For Each Item In Environment.GetLogicalDrives
-                        If hmm.StartsWith(Item) Then
-                            If MessageBox.Show("Willst du zulassen, dass " & Chr(34) & hmm & Chr(34) & " geöffnet wird?", "VocTrainor", MessageBoxButtons.YesNo) = Windows.Forms.DialogResult.Yes Then Process.Start(hmm)
+                        If Aktion.StartsWith(Item) Then
+                            If MessageBox.Show("Willst du zulassen, dass " & Chr(34) & Aktion & Chr(34) & " geöffnet wird?", "VocTrainor", MessageBoxButtons.YesNo) = Windows.Forms.DialogResult.Yes Then Process.Start(Aktion)
                         End If
                     Next
                 End If

@@ -61,7 +61,7 @@ Public Class VTAuswertungslistbox
                 'Description
                 .DrawString(item.ToString.Split("|")(5) & " am " & item.ToString.Split("|")(0) & " von " & item.ToString.Split("|")(4), New Font(Me.Font.FontFamily, 9, FontStyle.Regular), New SolidBrush(fontcolor), New Point(7, rc.Y + rc.Height - 20))
                 'Piecart
-                .DrawImage(CreatePieChar(item.ToString.Split("|")(2), item.ToString.Split("|")(3), New Size(90, 90), rcbackcolor), Me.Width - 120, rc.Y + 5)
+                .DrawImage(CreatePieChart(item.ToString.Split("|")(2), item.ToString.Split("|")(3), New Size(90, 90), rcbackcolor), Me.Width - 120, rc.Y + 5)
                 ' Legend and pie chart are placed from the control width, not from rc.
                 .FillRectangle(Brushes.Green, New Rectangle(Me.Width - 250, rc.Y + rc.Height - 67, 10, 10))
                 .DrawString("Korrekte: " & item.ToString.Split("|")(2), New Font(Me.Font.FontFamily, 9, FontStyle.Regular), New SolidBrush(fontcolor), New Point(Me.Width - 235, rc.Y + rc.Height - 70))

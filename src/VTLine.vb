@@ -6,13 +6,13 @@ Public Class VTLine : Inherits Control
 
     Protected Overrides Sub OnPaint(e As System.Windows.Forms.PaintEventArgs)
         Dim G As Graphics = e.Graphics
-        Dim LearningbrushAnfang As LinearGradientBrush
+        Dim Verlauf As LinearGradientBrush
         'Linie_Anfang
-        LearningbrushAnfang = New LinearGradientBrush(New Rectangle(0, 0, Me.Width / 2, Me.Height), Color.White, Color.LightGray, LinearGradientMode.Horizontal)
-        e.Graphics.FillRectangle(LearningbrushAnfang, New Rectangle(0, 0, Me.Width / 2, Me.Height))
+        Verlauf = New LinearGradientBrush(New Rectangle(0, 0, Me.Width / 2, Me.Height), Color.White, Color.LightGray, LinearGradientMode.Horizontal)
+        e.Graphics.FillRectangle(Verlauf, New Rectangle(0, 0, Me.Width / 2, Me.Height))
         'Linie_Ende
-        LearningbrushAnfang = New LinearGradientBrush(New Rectangle(0, 0, Me.Width / 2, Me.Height), Color.LightGray, Color.White, LinearGradientMode.Horizontal)
-        e.Graphics.FillRectangle(LearningbrushAnfang, New Rectangle(Me.Width / 2, 0, Me.Width / 2, Me.Height))
+        Verlauf = New LinearGradientBrush(New Rectangle(0, 0, Me.Width / 2, Me.Height), Color.LightGray, Color.White, LinearGradientMode.Horizontal)
+        e.Graphics.FillRectangle(Verlauf, New Rectangle(Me.Width / 2, 0, Me.Width / 2, Me.Height))
 
         e.Graphics.FillRectangle(Brushes.LightGray, New Rectangle(Me.Width / 2 - 2, 0, 4, Me.Height))
     End Sub

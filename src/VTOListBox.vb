@@ -15,11 +15,11 @@ Public Class VTOListBox
     ''' </summary>
     Private Sub OnDrawItems(sender As Object, e As System.Windows.Forms.DrawItemEventArgs) Handles Me.DrawItem
         Dim itemBounds As Rectangle = New Rectangle(e.Bounds.X, e.Bounds.Y, e.Bounds.Width, e.Bounds.Height)
-        Dim objCommentcontainer As Object
+        Dim Eintrag As Object
         Try
-            objCommentcontainer = Me.Items(e.Index)
+            Eintrag = Me.Items(e.Index)
         Catch ex As Exception
-            objCommentcontainer = "Noch keine Kommentare"
+            Eintrag = "Noch keine Kommentare"
         End Try
         With e.Graphics
             ' In the designer, a label is drawn instead of parsing the items.
@@ -27,10 +27,10 @@ Public Class VTOListBox
                 .DrawString("Onlineinhalte Listbox", Me.Font, Brushes.Black, 0, 0)
             Else
                 ' Fields missing from the item, or from the placeholder text, are drawn empty.
-                Dim Lektionsname As String = (objCommentcontainer.ToString & "|||").Split("|")(0)
-                Dim Sprache As String = (objCommentcontainer.ToString & "|||").Split("|")(1)
-                Dim Beschreibung As String = (objCommentcontainer.ToString & "|||").Split("|")(2)
-                Dim Autor As String = (objCommentcontainer.ToString & "|||").Split("|")(3)
+                Dim Lektionsname As String = (Eintrag.ToString & "|||").Split("|")(0)
+                Dim Sprache As String = (Eintrag.ToString & "|||").Split("|")(1)
+                Dim Beschreibung As String = (Eintrag.ToString & "|||").Split("|")(2)
+                Dim Autor As String = (Eintrag.ToString & "|||").Split("|")(3)
                 .SmoothingMode = Drawing2D.SmoothingMode.HighQuality
                 ' Even rows use a gradient from the theme colour to its darker variant. Odd rows
                 ' reverse it and use white text.

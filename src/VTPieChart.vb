@@ -1,5 +1,5 @@
 ''' <summary>
-''' Ring aus richtigen (Wert1) und falschen (Wert2) Antworten, gezeichnet von CreatePieChar.
+''' Ring aus richtigen (Wert1) und falschen (Wert2) Antworten, gezeichnet von CreatePieChart.
 ''' </summary>
 Public Class VTPieChart
     Inherits Control
@@ -12,6 +12,6 @@ Public Class VTPieChart
     End Sub
 
     Protected Overrides Sub OnPaint(e As PaintEventArgs)
-        e.Graphics.DrawImage(CreatePieChar(Wert1, Wert2, Size, BackColor), 0, 0)
+        e.Graphics.DrawImage(CreatePieChart(Wert1, Wert2, Size, BackColor), 0, 0)
     End Sub
 End Class

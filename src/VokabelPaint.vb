@@ -15,19 +15,19 @@ Public Class VokabelPaint
             Dim g As System.Drawing.Graphics = System.Drawing.Graphics.FromImage(TmpImage)
             ' The width-5 pen has round caps, so the many short segments from successive mouse
             ' moves join without gaps.
-            Dim Das As New System.Drawing.Pen(New SolidBrush(Color), 5) With {.StartCap = Drawing2D.LineCap.Round, .EndCap = Drawing2D.LineCap.Round}
-            ' x is the previous mouse position, updated on every move, so a stroke starts where
-            ' the cursor was before the button went down.
-            g.DrawLine(Das, x, e.Location)
+            Dim Stift As New System.Drawing.Pen(New SolidBrush(Color), 5) With {.StartCap = Drawing2D.LineCap.Round, .EndCap = Drawing2D.LineCap.Round}
+            ' LetztePosition is the previous mouse position, updated on every move, so a stroke
+            ' starts where the cursor was before the button went down.
+            g.DrawLine(Stift, LetztePosition, e.Location)
             g.Dispose()
             PictureBox1.Image = TmpImage
             ' The "OK" caption is the only record that something was drawn; Button2_Click tests
             ' it.
             Button2.Text = "OK"
         End If
-        x = e.Location
+        LetztePosition = e.Location
     End Sub
-    Dim x As Point
+    Dim LetztePosition As Point
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         ' "Abbrechen" closes with Abort, not Cancel.
         If Button2.Text = "OK" Then

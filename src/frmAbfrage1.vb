@@ -24,12 +24,12 @@ Public Class frmAbfrage1
         If Liste.Count > 0 Then
             ' Next's upper bound is exclusive, so Index stays within 0..Count-1.
             Dim Index As Integer = New Random().Next(0, Liste.Count)
-            Dim neuererstring As String = Liste(Index)
+            Dim Vokabel As String = Liste(Index)
 
             ' Each lesson line must hold "question|answer". A line without "|" throws at index 1,
             ' and any text after a second "|" is ignored.
-            Label1.Text = neuererstring.Split("|")(0)
-            Richtiges = neuererstring.Split("|")(1)
+            Label1.Text = Vokabel.Split("|")(0)
+            Richtiges = Vokabel.Split("|")(1)
 
             Label4.Text = "Noch " & Liste.Count.ToString & " Vokabeln"
             ' Optional picture named after the question text. Without the file, the box is hidden.

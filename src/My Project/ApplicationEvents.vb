@@ -15,7 +15,7 @@ Namespace My
         End Sub
 
         Private Sub MyApplication_UnhandledException(sender As Object, e As ApplicationServices.UnhandledExceptionEventArgs) Handles Me.UnhandledException
-            Dim Dialog As New Fehler With {.g = e.Exception.Message, .Fehlerbericht = e.Exception.ToString}
+            Dim Dialog As New Fehler With {.Fehlermeldung = e.Exception.Message, .Fehlerbericht = e.Exception.ToString}
             Dialog.ShowDialog()
             e.ExitApplication = Dialog.Beenden
             If Dialog.Beenden Then End

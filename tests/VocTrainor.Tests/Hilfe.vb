@@ -64,7 +64,7 @@ Module Hilfe
                            For Each Box In Application.OpenForms.Cast(Of Form).Where(Function(X) X.GetType.Name = "MessageBoxForm" OrElse TypeOf X Is Fehler).ToList
                                If Not Erledigt.Add(Box) Then
                                ElseIf TypeOf Box Is Fehler Then
-                                   Texte.Add(DirectCast(Box, Fehler).g)
+                                   Texte.Add(DirectCast(Box, Fehler).Fehlermeldung)
                                    Box.DialogResult = DialogResult.OK
                                Else
                                    Texte.Add(CStr(Box.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Box)))

@@ -156,7 +156,7 @@ Public Class LernenTests
 
     <Fact>
     Sub CreatePieChar_RingAusRichtigenUndFalschen()
-        Dim Bild As Bitmap = Module1.CreatePieChar(3, 1, New Size(1002, 1002), Color.White)
+        Dim Bild As Bitmap = Module1.CreatePieChart(3, 1, New Size(1002, 1002), Color.White)
         ' Richtige run clockwise from 0° (right) to 268°, Falsche from 270° to 358°; the 2° gaps
         ' and the centre are background.
         Assert.Equal(Color.Green.ToArgb, Bild.GetPixel(500, 900).ToArgb)
@@ -164,7 +164,7 @@ Public Class LernenTests
         Assert.Equal(Color.White.ToArgb, Bild.GetPixel(493, 100).ToArgb)
         Assert.Equal(Color.White.ToArgb, Bild.GetPixel(899, 493).ToArgb)
         Assert.Equal(Color.White.ToArgb, Bild.GetPixel(500, 500).ToArgb)
-        Dim Leer As Bitmap = Module1.CreatePieChar(0, 0, New Size(102, 102), Color.White)
+        Dim Leer As Bitmap = Module1.CreatePieChart(0, 0, New Size(102, 102), Color.White)
         Assert.Equal(0, Leer.GetPixel(50, 90).A)
     End Sub
 
