@@ -1,4 +1,3 @@
-Imports System.Windows.Forms.VisualStyles.VisualStyleElement.Menu
 Imports System.IO
 Imports System.Math
 Imports System.Drawing.Drawing2D

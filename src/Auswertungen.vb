@@ -23,9 +23,8 @@ Public Class Auswertungen
 
                 'Zeilen im Detailfenster hinzufügen   
                 VtAuswertungslistbox1.Items.Add(line)
-                ' Matches ItemHeight 100, so every row fits and TabPage2 scrolls instead of the
-                ' list box.
-                VtAuswertungslistbox1.Height = VtAuswertungslistbox1.Items.Count * 100
+                ' Every row fits, so TabPage2 scrolls instead of the list box.
+                VtAuswertungslistbox1.Height = VtAuswertungslistbox1.Items.Count * VtAuswertungslistbox1.ItemHeight
 
                 'Series auf der ersten Chart hinzufügen im Falle, dass es  die Lektion noch nicht gab
                 Dim included As Boolean = False

@@ -214,7 +214,6 @@ Public Class EventManager
         ' The part before "|" picks the category and the rest becomes the title. Items without a
         ' case get only the category heading.
         ToolTip1.ToolTipTitle = ListBox1.SelectedItem.ToString.Split("|").Last
-        Dim All As String = ListBox1.SelectedItem.ToString
         Dim [Type] As String = ListBox1.SelectedItem.ToString.Split("|").First
         Dim [Short] As String = ListBox1.SelectedItem.ToString.Split("|").Last
         Dim Beschreibung As String = ""

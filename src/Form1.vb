@@ -71,7 +71,7 @@ Public Class Form1
             Inhalt.AppendLine(Lektionen(i).Name & "|" & Lektionen(i).Beschreibung & "|" & Lektionen(i).Sprache.ToString)
         Next
 
-        File.WriteAllText(Path.Combine(Dir & "\VocTrainor\Lektionen.ini").ToString(), Inhalt.ToString())
+        File.WriteAllText(Dir & "\VocTrainor\Lektionen.ini", Inhalt.ToString())
         Return True
     End Function
 
@@ -126,7 +126,7 @@ Public Class Form1
             Inhalt.AppendLine("Italienisch")
             Inhalt.AppendLine("Lateinisch")
             Inhalt.AppendLine("Russisch")
-            File.WriteAllText(Path.Combine(Dir & "\VocTrainor\Sprachen.ini").ToString(), Inhalt.ToString())
+            File.WriteAllText(Dir & "\VocTrainor\Sprachen.ini", Inhalt.ToString())
         Catch ex As Exception
         End Try
         ' Each MkDir has its own Try so that an existing folder does not skip creating the next
@@ -256,7 +256,7 @@ Public Class Form1
             Inhalt.AppendLine(VtLinkLabel13.Text)
         End If
 
-        File.WriteAllText(Path.Combine(Dir & "\VocTrainor\Verlauf.ini").ToString(), Inhalt.ToString())
+        File.WriteAllText(Dir & "\VocTrainor\Verlauf.ini", Inhalt.ToString())
         ' Reload so the labels and the ZuletztVerwendet fields follow the new order at once.
         ZuletztGeöffnetLaden()
         EventAuslösen("lectionopen=" & L.Name.ToUpper)
@@ -319,7 +319,7 @@ Public Class Form1
             Inhalt.AppendLine(VtAuswertungslistbox1.Items(i).ToString)
         Next
         ' Writes one list item per line, the format AuswertungenLaden reads back.
-        File.WriteAllText(Path.Combine(Dir & "\VocTrainor\Auswertungen.ini").ToString, Inhalt.ToString)
+        File.WriteAllText(Dir & "\VocTrainor\Auswertungen.ini", Inhalt.ToString)
     End Sub
 
     Sub AuswertungenLaden()

@@ -53,7 +53,7 @@ Public Class LektionNeu
             For r = 0 To ComboBox1.Items.Count - 1
                 SB.AppendLine(ComboBox1.Items(r).ToString)
             Next
-            IO.File.WriteAllText(IO.Path.Combine(Form1.Dir & "\VocTrainor\Sprachen.ini").ToString, SB.ToString)
+            IO.File.WriteAllText(Form1.Dir & "\VocTrainor\Sprachen.ini", SB.ToString)
         End If
         Dim Lek As New Lektion
         Lek.Name = TextBox1.Text

@@ -48,7 +48,6 @@ Public Class RessourcenManager1
                 Using stream As New IO.FileStream(File, IO.FileMode.Open), Bild As New Bitmap(stream)
                     ImageList1.Images.Add(New Bitmap(Bild))
                     ImageList2.Images.Add(New Bitmap(Bild))
-                    stream.Dispose()
                 End Using
 
             Else

@@ -9,7 +9,6 @@ Public Class Ressourcenmanager
         For Each f_e As String In Directory.GetFiles(Form1.Dir & "\VocTrainor\Bilder", "*.png")
             Using fs As New FileStream(f_e, FileMode.Open)
                 ImageList1.Images.Add(New Bitmap(fs))
-                fs.Dispose()
             End Using
             ImageList1.Images.Add(Image.FromFile(f_e.Replace("\", IO.Path.DirectorySeparatorChar)))
             Dim lvi As New ListViewItem

@@ -76,7 +76,7 @@ Public Class VTOCommentlistbox
                     .DrawString(Kommentar, New Font("Segoe UI", 10), Brushes.White, (itemBounds.X) + 20, (itemBounds.Y) + 15 - CInt(.MeasureString(Kommentar, New Font("Segoe UI", 10)).Height / 2))
                 End If
             End If
-            .DrawString(Nutzer, New Font("Segoe UI", 7.5), Brushes.Black, CType((itemBounds.Right - 30), Single), CType(itemBounds.Bottom - 2, Single))
+            .DrawString(Nutzer, New Font("Segoe UI", 7.5), Brushes.Black, itemBounds.Right - 30, itemBounds.Bottom - 2)
         End With
     End Sub
     Private Sub VTOCommentlistbox_DoubleClick(sender As Object, e As EventArgs) Handles Me.DoubleClick

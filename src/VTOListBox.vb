@@ -39,23 +39,23 @@ Public Class VTOListBox
                     .DrawString(Lektionsname, New Font("Segoe UI", 14, FontStyle.Bold), Brushes.Black, itemBounds.X + 5, itemBounds.Y) 'Lektionsname zeichnen
                     ' Labels start at x+6 and values at x+100, on rows y+25 and y+42 within the 60
                     ' px item.
-                    .DrawString("Sprache: ", New Font("Segoe UI", 10, FontStyle.Bold), Brushes.Black, CType(itemBounds.X + 6, Single), CType(itemBounds.Y + 25, Single))
-                    .DrawString(Sprache, New Font("Segoe UI", 10), Brushes.Black, CType(itemBounds.X + 100, Single), CType(itemBounds.Y + 25, Single))
-                    .DrawString("Beschreibung", New Font("Segoe UI", 10, FontStyle.Bold), Brushes.Black, CType(itemBounds.X + 6, Single), CType(itemBounds.Y + 42, Single))
-                    .DrawString(Beschreibung, New Font("Segoe UI", 10), Brushes.Black, CType(itemBounds.X + 100, Single), CType(itemBounds.Y + 42, Single))
+                    .DrawString("Sprache: ", New Font("Segoe UI", 10, FontStyle.Bold), Brushes.Black, itemBounds.X + 6, itemBounds.Y + 25)
+                    .DrawString(Sprache, New Font("Segoe UI", 10), Brushes.Black, itemBounds.X + 100, itemBounds.Y + 25)
+                    .DrawString("Beschreibung", New Font("Segoe UI", 10, FontStyle.Bold), Brushes.Black, itemBounds.X + 6, itemBounds.Y + 42)
+                    .DrawString(Beschreibung, New Font("Segoe UI", 10), Brushes.Black, itemBounds.X + 100, itemBounds.Y + 42)
                     ' The label is placed left by the width of "Von: " plus the author, so it ends
                     ' where the right-aligned author begins.
-                    .DrawString("von:", New Font("Segoe UI", 10, FontStyle.Bold), Brushes.Black, CType(itemBounds.Right - .MeasureString("Von: " & Autor, New Font("Segoe UI", 10)).Width, Single), CType(itemBounds.Y + 2, Single))
-                    .DrawString(Autor, New Font("Segoe UI", 10), Brushes.Black, CType(itemBounds.Right - .MeasureString(Autor, New Font("Segoe UI", 10)).Width, Single), CType(itemBounds.Y + 2, Single))
+                    .DrawString("von:", New Font("Segoe UI", 10, FontStyle.Bold), Brushes.Black, itemBounds.Right - .MeasureString("Von: " & Autor, New Font("Segoe UI", 10)).Width, itemBounds.Y + 2)
+                    .DrawString(Autor, New Font("Segoe UI", 10), Brushes.Black, itemBounds.Right - .MeasureString(Autor, New Font("Segoe UI", 10)).Width, itemBounds.Y + 2)
                 Else
                     .FillRectangle(New LinearGradientBrush(itemBounds, DunklereFarbe(My.Settings.Farbe), My.Settings.Farbe, Drawing2D.LinearGradientMode.Horizontal), itemBounds) 'Hintergrund zeichnen
                     .DrawString(Lektionsname, New Font("Segoe UI", 14, FontStyle.Bold), Brushes.White, itemBounds.X + 5, itemBounds.Y) 'Lektionsname zeichnen
-                    .DrawString("Sprache: ", New Font("Segoe UI", 10, FontStyle.Bold), Brushes.White, CType(itemBounds.X + 6, Single), CType(itemBounds.Y + 25, Single))
-                    .DrawString(Sprache, New Font("Segoe UI", 10), Brushes.White, CType(itemBounds.X + 100, Single), CType(itemBounds.Y + 25, Single))
-                    .DrawString("Beschreibung", New Font("Segoe UI", 10, FontStyle.Bold), Brushes.White, CType(itemBounds.X + 6, Single), CType(itemBounds.Y + 42, Single))
-                    .DrawString(Beschreibung, New Font("Segoe UI", 10), Brushes.White, CType(itemBounds.X + 100, Single), CType(itemBounds.Y + 42, Single))
-                    .DrawString("von:", New Font("Segoe UI", 10, FontStyle.Bold), Brushes.White, CType(itemBounds.Right - .MeasureString("Von: " & Autor, New Font("Segoe UI", 10)).Width, Single), CType(itemBounds.Y + 2, Single))
-                    .DrawString(Autor, New Font("Segoe UI", 10), Brushes.White, CType(itemBounds.Right - .MeasureString(Autor, New Font("Segoe UI", 10)).Width, Single), CType(itemBounds.Y + 2, Single))
+                    .DrawString("Sprache: ", New Font("Segoe UI", 10, FontStyle.Bold), Brushes.White, itemBounds.X + 6, itemBounds.Y + 25)
+                    .DrawString(Sprache, New Font("Segoe UI", 10), Brushes.White, itemBounds.X + 100, itemBounds.Y + 25)
+                    .DrawString("Beschreibung", New Font("Segoe UI", 10, FontStyle.Bold), Brushes.White, itemBounds.X + 6, itemBounds.Y + 42)
+                    .DrawString(Beschreibung, New Font("Segoe UI", 10), Brushes.White, itemBounds.X + 100, itemBounds.Y + 42)
+                    .DrawString("von:", New Font("Segoe UI", 10, FontStyle.Bold), Brushes.White, itemBounds.Right - .MeasureString("Von: " & Autor, New Font("Segoe UI", 10)).Width, itemBounds.Y + 2)
+                    .DrawString(Autor, New Font("Segoe UI", 10), Brushes.White, itemBounds.Right - .MeasureString(Autor, New Font("Segoe UI", 10)).Width, itemBounds.Y + 2)
                 End If
             End If
         End With

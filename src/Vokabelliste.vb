@@ -49,7 +49,7 @@ Public Class Vokabelliste
         For i As Integer = 0 To ListBox1.Items.Count - 1
             Text.AppendLine(ListBox1.Items(i).ToString())
         Next
-        System.IO.File.WriteAllText(System.IO.Path.Combine(Pfad).ToString(), Text.ToString)
+        System.IO.File.WriteAllText(Pfad, Text.ToString)
     End Sub
 
     Private Sub VtLinkLabel2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VtLinkLabel2.Click
