@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.Math
 Imports System.Drawing.Drawing2D
 
 Public Class Abfrage1

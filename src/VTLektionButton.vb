@@ -2,11 +2,10 @@ Imports System.Drawing.Drawing2D
 Imports System.Drawing.Imaging
 
 ''' <summary>
-''' Initialized through the Image property while Bild is still Nothing, so all three stay Nothing
-''' until Image is assigned.
+''' All three images stay Nothing until Image is assigned.
 ''' </summary>
 Public Class VTLektionButton : Inherits Control
-    Private Bild As Image = Image, Bild2 As Image = Image, Bild3 As Image = Image
+    Private Bild, Bild2, Bild3 As Image
     Private GP As GraphicsPath
     Public Shadows Property Image() As Image
         Get

@@ -18,7 +18,6 @@ Public Class VTTabControl
     Private HoverTab As Integer = 0
     Private IsHover As Boolean = False
 
-    <System.ComponentModel.Browsable(True)>
     Public Sub New()
         MyBase.New()
         Me.SetStyle(ControlStyles.UserPaint Or ControlStyles.ResizeRedraw Or ControlStyles.AllPaintingInWmPaint Or ControlStyles.DoubleBuffer, True) 'Doppelpufferung einschalten um das Flackern der Komponente beim Zeichnen der Einzelteile zu unterdrücken

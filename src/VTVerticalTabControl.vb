@@ -14,7 +14,6 @@ Public Class VTVerticalTabControl
     Private HoverTab As Integer = 0
     Private IsHover As Boolean = False
 
-    <System.ComponentModel.Browsable(True)>
     Public Sub New()
         MyBase.New()
         Me.SetStyle(ControlStyles.UserPaint Or ControlStyles.ResizeRedraw Or ControlStyles.AllPaintingInWmPaint Or ControlStyles.DoubleBuffer, True) 'Doppelpufferung einschalten um das Flackern der Komponente beim Zeichnen der Einzelteile zu unterdrücken
