@@ -10,7 +10,7 @@ Public Class Form1
     Private ZuletztVerwendet1 As String = ""
     Private ZuletztVerwendet2 As String = ""
     Private ZuletztVerwendet3 As String = ""
-    Private AboutMoveY As Integer
+    Private NotizenMoveY As Integer
 
     ''' <summary>
     ''' Interval 1 only asks for the fastest rate; the Windows Forms timer fires far less often,
@@ -441,13 +441,13 @@ Public Class Form1
         If e.Button = Windows.Forms.MouseButtons.Left Then
             ' e.Y is relative to the panel, so moving by its offset from the grab point keeps that
             ' point under the cursor. The bottom stays 28 px above Me.Height, as in the slide.
-            Panel1.Top += (e.Y - AboutMoveY)
+            Panel1.Top += (e.Y - NotizenMoveY)
             Panel1.Height = Me.Height - 28 - Panel1.Top
         End If
     End Sub
 
     Private Sub Panel1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Panel1.MouseDown
-        AboutMoveY = e.Y
+        NotizenMoveY = e.Y
         Notizen1.BackColor = My.Settings.Farbe
         ' The notes form is attached on press so it is visible while dragging. It is removed again
         ' when the panel returns down.

@@ -37,8 +37,7 @@ Public Class Memory
         Next
         Dim rnd As New Random
 
-        ' This local hides the AktuellesItem property.
-        Dim AktuellesItem As String = ""
+        Dim Zeile As String = ""
 
         ' A lesson without words has no cards to deal; the game slides out again.
         If Liste.Count = 0 Then
@@ -51,13 +50,13 @@ Public Class Memory
         ' Lines are drawn with replacement, so pairs can repeat.
         For Each ctrl As Control In Me.Controls
             If ctrl.Text = "" Then
-                If AktuellesItem = "" Then
-                    AktuellesItem = Liste(rnd.Next(0, Liste.Count))
-                    ctrl.Text = AktuellesItem.Split("|").First
+                If Zeile = "" Then
+                    Zeile = Liste(rnd.Next(0, Liste.Count))
+                    ctrl.Text = Zeile.Split("|").First
 
                 Else
-                    ctrl.Text = AktuellesItem.Split("|").Last
-                    AktuellesItem = ""
+                    ctrl.Text = Zeile.Split("|").Last
+                    Zeile = ""
                 End If
             End If
 

@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.Net
 
 Public Class OnlineinhalteLektion
     Public Property LektionName As String = ""
@@ -11,10 +10,10 @@ Public Class OnlineinhalteLektion
         Invoke(Sub() VtLade1.Visible = True)
         Try
             Invoke(Sub() Label4.Text = LektionName)
-            Dim x = Onlineinhalte.WRequest("kommentare", LektionName, "")
+            Dim Kommentare = Onlineinhalte.WRequest("kommentare", LektionName, "")
             Invoke(Sub()
                        VtoCommentlistbox1.Items.Clear()
-                       For Each s As String In x.Split("|")
+                       For Each s As String In Kommentare.Split("|")
                            ' Skips the empty or one-character pieces around separators.
                            If s.Trim.Length > 1 Then
                                VtoCommentlistbox1.Items.Add(s)
@@ -22,18 +21,18 @@ Public Class OnlineinhalteLektion
                        Next
                        TextBox1.Text = ""
                    End Sub)
-            Dim q = Onlineinhalte.WRequest("info", LektionName, "")
+            Dim Info = Onlineinhalte.WRequest("info", LektionName, "")
             ' The info reply splits on "|". Part 1 holds uploader, language and description,
             ' separated by commas, and part 2 holds the date. A shorter reply throws, and the
             ' labels keep their previous text.
-            Dim e = q.Split("|")(1)
+            Dim Artikel = Info.Split("|")(1)
             Invoke(Sub()
-                       Label1.Text = e.Split(",")(1)
-                       Label2.Text = e.Split(",")(2)
-                       Label3.Text = "hochgeladen von 👤" & e.Split(",")(0) & Chr(13) & Chr(10) & "am " & q.Split("|")(2)
+                       Label1.Text = Artikel.Split(",")(1)
+                       Label2.Text = Artikel.Split(",")(2)
+                       Label3.Text = "hochgeladen von 👤" & Artikel.Split(",")(0) & Chr(13) & Chr(10) & "am " & Info.Split("|")(2)
                    End Sub)
             ' The picture is looked up by language, not by lesson.
-            Dim bild = DateiIn(Form1.Dir & "\VocTrainor\Bilder\", e.Split(",")(1) & ".png")
+            Dim bild = DateiIn(Form1.Dir & "\VocTrainor\Bilder\", Artikel.Split(",")(1) & ".png")
             If IO.File.Exists(bild) Then
                 Invoke(Sub() PictureBox1.Image = Image.FromFile(bild))
             End If
@@ -63,10 +62,9 @@ Public Class OnlineinhalteLektion
 
     Public Sub Download()
         Dim datei = DateiIn(Form1.Dir & "\VocTrainor\Lektionen\", LektionName & ".ini")
-        Dim x = Onlineinhalte.WRequest("download", LektionName, "")
-        Dim wc As WebClient = New WebClient()
+        Dim Inhalt = Onlineinhalte.WRequest("download", LektionName, "")
         Using w As StreamWriter = New StreamWriter(datei)
-            w.Write(x)
+            w.Write(Inhalt)
         End Using
         Dim lek As New Lektion
         lek.Name = LektionName

@@ -41,12 +41,9 @@ Public Class VTImageList
             ' strip spans -20..0 and the right strip spans Width..Width+20, so neither is visible.
             .FillRectangle(New SolidBrush(DunklereFarbe(ColorTranslator.FromHtml(Settings.Load("Farbe")))), New Rectangle(HoverFortschritt, 0, 20, Me.Height))
             .FillRectangle(New SolidBrush(DunklereFarbe(ColorTranslator.FromHtml(Settings.Load("Farbe")))), New Rectangle(Me.Width - 20 - HoverFortschritt, 0, 20, Me.Height))
-            Dim Einstellungen As Pen = New Pen(Brushes.White, 3)
-            Einstellungen.StartCap = Drawing2D.LineCap.Round
-            Einstellungen.EndCap = Drawing2D.LineCap.Round
-            ' Both names refer to the same Pen, so changing the colour here also changes
-            ' Einstellungen.
-            Dim Zeichentinte As Pen = Einstellungen
+            Dim Zeichentinte As Pen = New Pen(Brushes.White, 3)
+            Zeichentinte.StartCap = Drawing2D.LineCap.Round
+            Zeichentinte.EndCap = Drawing2D.LineCap.Round
             If IsLeftHover Then
                 Zeichentinte.Color = Color.Black
             Else
