@@ -155,7 +155,7 @@ Public Class LernenTests
     End Sub
 
     <Fact>
-    Sub CreatePieChar_RingAusRichtigenUndFalschen()
+    Sub CreatePieChart_RingAusRichtigenUndFalschen()
         Dim Bild As Bitmap = Module1.CreatePieChart(3, 1, New Size(1002, 1002), Color.White)
         ' Richtige run clockwise from 0° (right) to 268°, Falsche from 270° to 358°; the 2° gaps
         ' and the centre are background.
